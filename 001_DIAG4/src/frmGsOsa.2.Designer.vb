@@ -1,0 +1,59 @@
+Partial Class frmGsOsa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents MnuFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuLoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuSaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MnuCloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuCreateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuCOMPortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuLanguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuTemperatureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuCelsiusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuFahrenheitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents fraCustomer As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents fraO2Level As System.Windows.Forms.GroupBox
+    Friend WithEvents lblO2Level As System.Windows.Forms.Label
+    Friend WithEvents fraGraph01 As System.Windows.Forms.Panel
+    Friend WithEvents lblGraph01_12 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_11 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_10 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_9 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_8 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_7 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_6 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_5 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_4 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_3 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_2 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph01_1 As System.Windows.Forms.Label
+    Friend WithEvents picGraph01 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblGraph01_0 As System.Windows.Forms.Label
+    Friend WithEvents lblTemperature As System.Windows.Forms.Label
+    Friend WithEvents picLEDAlarm As System.Windows.Forms.PictureBox
+    Friend WithEvents picLEDFault As System.Windows.Forms.PictureBox
+    Friend WithEvents picLEDPower As System.Windows.Forms.PictureBox
+    Friend WithEvents lblRelayAlarm1 As System.Windows.Forms.Label
+    Friend WithEvents lblRelayAlarm2 As System.Windows.Forms.Label
+    Friend WithEvents lblRelaySignal As System.Windows.Forms.Label
+    Friend WithEvents lblRelayFault As System.Windows.Forms.Label
+    Friend WithEvents picLEDNormalOperation As System.Windows.Forms.PictureBox
+    Friend WithEvents picLEDInitialization As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInitializationTime As System.Windows.Forms.Label
+    Friend WithEvents picLEDCalibration As System.Windows.Forms.PictureBox
+    Friend WithEvents lblRuntimeSaved As System.Windows.Forms.Label
+    Friend WithEvents lblManufacturing As System.Windows.Forms.Label
+    Friend WithEvents fraStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents picPower As System.Windows.Forms.PictureBox
+    Friend WithEvents picFault As System.Windows.Forms.PictureBox
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmTMuS
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Friend WithEvents lblSoftwareRelaisModuleLeg02 As System.Windows.Forms.Label
+    Friend WithEvents fraSoftwareDevice As System.Windows.Forms.GroupBox
+    Friend WithEvents tmrValidateDeviceSettings As System.Windows.Forms.Timer
+    Friend WithEvents objTooltip As System.Windows.Forms.ToolTip
+    Friend WithEvents tmrValidateAirflowSettings As System.Windows.Forms.Timer
+    Friend WithEvents fraGraph02 As System.Windows.Forms.Panel
+    Friend WithEvents lblGraph02_4 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_10 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_9 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_8 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_7 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_6 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_5 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_3 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_2 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_1 As System.Windows.Forms.Label
+    Friend WithEvents lblGraph02_0 As System.Windows.Forms.Label
+    Friend WithEvents picGraph02 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblErrMainboard09 As System.Windows.Forms.Label
+    Friend WithEvents picErrMainboard09 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblErrMainboard08 As System.Windows.Forms.Label
+    Friend WithEvents picErrMainboard08 As System.Windows.Forms.PictureBox
+    Friend WithEvents cboFanLevelUser As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFanLevel As System.Windows.Forms.Label
+    Friend WithEvents fraAirflowSettingsWithoutPressureSensor As System.Windows.Forms.Panel
+    Friend WithEvents numAirPressureUser As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAirPressureU As System.Windows.Forms.Label
+    Friend WithEvents lblAirPressure As System.Windows.Forms.Label
+    Friend WithEvents lblAirPressureD As System.Windows.Forms.Label
+    Friend WithEvents numGeoHeightUser As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblGeoHeightU As System.Windows.Forms.Label
+    Friend WithEvents lblGeoHeight As System.Windows.Forms.Label
+    Friend WithEvents lblGeoHeightD As System.Windows.Forms.Label
+    Friend WithEvents objProgressBarWait As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblProgressBarWait As System.Windows.Forms.Label
+    Friend WithEvents fraPatternAvailable As System.Windows.Forms.GroupBox
+    Friend WithEvents lblParameterFan As System.Windows.Forms.Label
+    Friend WithEvents lblParameterFanHead As System.Windows.Forms.Label
+    Friend WithEvents lblPatternFireHead As System.Windows.Forms.Label
+    Friend WithEvents lblPatternIllusionHead As System.Windows.Forms.Label
+    Friend WithEvents lstPatternIllusion As System.Windows.Forms.ListBox
+    Friend WithEvents lstPatternFire As System.Windows.Forms.ListBox
+    Friend WithEvents lblParameterPatternHead As System.Windows.Forms.Label
+    Friend WithEvents lblParameterPattern As System.Windows.Forms.Label
+    Friend WithEvents lblSoftwareRelaisModule04 As System.Windows.Forms.Label
+    Friend WithEvents lblSoftwareRelaisModule03 As System.Windows.Forms.Label
+    Friend WithEvents lblSoftwareRelaisModuleLeg04 As System.Windows.Forms.Label
+    Friend WithEvents lblSoftwareRelaisModuleLeg03 As System.Windows.Forms.Label
+    Friend WithEvents lblSerialRelaisModule04 As System.Windows.Forms.Label
+    Friend WithEvents lblSerialRelaisModule03 As System.Windows.Forms.Label
+    Friend WithEvents MnuAssistantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuCheckEN54ISO7240ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents picErrMainboard10 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblErrMainboard10 As System.Windows.Forms.Label
+    Friend WithEvents lblErrDetector04 As System.Windows.Forms.Label
+    Friend WithEvents picErrDetector04 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblErrDetector05 As System.Windows.Forms.Label
+    Friend WithEvents picErrDetector05 As System.Windows.Forms.PictureBox
+    Friend WithEvents picErrAirflow08 As System.Windows.Forms.PictureBox
+#End Region
+End Class

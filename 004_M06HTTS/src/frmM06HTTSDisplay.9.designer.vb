@@ -1,0 +1,4 @@
+Partial Class frmM06HTTSDisplay
+    Inherits System.Windows.Forms.Form
+
+End Class
