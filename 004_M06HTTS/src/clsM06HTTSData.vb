@@ -823,6 +823,90 @@ Public Class clsM06HTTSData
 
 #End Region
 
+#Region "DataDecoder"
+
+    ''' <summary>
+    ''' Decodes one stamped status telegram. Returns 0 for a valid telegram and -1 for an invalid
+    ''' one (the display reads any nonzero result as "invalid").
+    ''' Layout (this module's choice; multi-byte fields little-endian like the detector blocks).
+    ''' p is the index of the device number: 4 in an extended frame (aData(1) = &amp;HFF, payload
+    ''' length L in aData(2..3), high byte first), 2 in a short one (L = aData(1)).
+    '''   p+0       device number (5, 6: L = 269; 12, 16, 29: L = 273)
+    '''   p+1..p+2  mainboard software number, p+3 variant, p+4 version
+    '''   p+5       number of detectors
+    '''   p+6, p+7  smoke bargraph in % (0..100), detector 1, detector 2
+    '''   p+8       LED power, p+9 LED fault (0 off, 1 blinking, 2 on)
+    '''   p+10..12  LED main / pre / info alarm detector 1, p+13..15 the same for detector 2
+    '''   p+16, p+17 relays detector 1, 2: bit 0 main alarm, 1 pre alarm, 2 info alarm (1 = active),
+    '''             bit 3 fault relay (1 = normal, 0 = fault)
+    '''   p+18..19  mainboard flags active, p+20..21 saved, p+22..23 valid (bit n = flag n):
+    '''             0/1 detector 1/2 communication, 2 mainboard communication, 3 common error,
+    '''             4 switch-off present, 5 switch-off fault, 6 switch-off LED on, 12/13 airflow
+    '''             too small/too large detector 1, 14/15 the same for detector 2
+    '''   p+24..27  detailed mainboard flags active, p+28..31 saved, p+32..35 valid
+    '''   p+36      detector block 1 (73 bytes; 117 for devices 12, 16, 29), block 2 right after
+    ''' Invalid: the blocks do not lie inside the payload, or any field cannot be read.
+    ''' </summary>
+    Friend Function DataDecoder(ByVal aData() As Byte) As Integer
+        Dim p As Integer
+        Dim iLength As Integer
+        Dim iBlock As Integer
+
+        Try
+            DeviceData = aData
+            If aData(1) = &HFF Then
+                p = 4
+                iLength = aData(2) * 256 + aData(3)
+            Else
+                p = 2
+                iLength = aData(1)
+            End If
+            DeviceNumber = aData(p)
+            If (DeviceNumber = 12) Or (DeviceNumber = 16) Or (DeviceNumber = 29) Then
+                iBlock = 117
+            Else
+                iBlock = 73
+            End If
+            If 36 + 2 * iBlock > iLength Then Return -1
+
+            SoftwareNumberMainboard = BitConverter.ToUInt16(aData, p + 1)
+            SoftwareVariantMainboard = aData(p + 3)
+            SoftwareVersionMainboard = aData(p + 4)
+            SoftwareMainboard = Format$(SoftwareNumberMainboard, "#0000") & "." & Format$(SoftwareVariantMainboard, "#00") & "." & Format$(SoftwareVersionMainboard, "#000")
+            NumberOfDetectors = aData(p + 5)
+            LEDPower = aData(p + 8)
+            LEDFault = aData(p + 9)
+            For i As Integer = 0 To 1
+                SmokelevelBargraph(i) = aData(p + 6 + i)
+                LEDMainAlarm(i) = aData(p + 10 + 3 * i)
+                LEDPreAlarm(i) = aData(p + 11 + 3 * i)
+                LEDInfoAlarm(i) = aData(p + 12 + 3 * i)
+                RelayMainAlarm(i) = aData(p + 16 + i) And 1
+                RelayPreAlarm(i) = (aData(p + 16 + i) >> 1) And 1
+                RelayInfoAlarm(i) = (aData(p + 16 + i) >> 2) And 1
+                RelayFault(i) = (aData(p + 16 + i) >> 3) And 1
+            Next
+            For i As Integer = 0 To 15
+                ErrorFlagsMainboard(i) = ((BitConverter.ToUInt16(aData, p + 18) >> i) And 1) = 1
+                ErrorFlagsMainboardSaved(i) = ((BitConverter.ToUInt16(aData, p + 20) >> i) And 1) = 1
+                ErrorFlagsMainboardValid(i) = ((BitConverter.ToUInt16(aData, p + 22) >> i) And 1) = 1
+            Next
+            For i As Integer = 0 To 31
+                ErrorFlagsMainboardDetailed(i) = ((BitConverter.ToUInt32(aData, p + 24) >> i) And 1UI) = 1UI
+                ErrorFlagsMainboardSavedDetailed(i) = ((BitConverter.ToUInt32(aData, p + 28) >> i) And 1UI) = 1UI
+                ErrorFlagsMainboardValidDetailed(i) = ((BitConverter.ToUInt32(aData, p + 32) >> i) And 1UI) = 1UI
+            Next
+
+            If DataDecoderDetectors(aData, 0, p + 36) <> 0 Then Return -1
+            If DataDecoderDetectors(aData, 1, p + 36 + iBlock) <> 0 Then Return -1
+            Return 0
+        Catch ex As Exception
+            Return -1
+        End Try
+    End Function
+
+#End Region
+
 #Region "DataDecoderDetectors"
 
     ''' <summary>

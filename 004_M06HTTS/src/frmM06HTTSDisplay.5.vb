@@ -214,7 +214,7 @@ Partial Public Class frmM06HTTSDisplay
 				mclsGraph01.BargraphPointerLeft = Color.CornflowerBlue
 				mclsGraph01.BargraphPointerRight = Color.DarkBlue
 				' The composite value is drawn on a 0 to 100 scale.
-				mclsGraph01.BargraphPercentValue = mclsGraph01.BargraphConvertToPercent(.ValueComposite(0), 0, 100) 'it's scaled 0%...100%
+				mclsGraph01.BargraphPercentValue = mclsGraph01.BargraphConvertToPercent(.SmokelevelBargraph(0), 0, 100) 'it's scaled 0%...100%
 				mclsGraph01.Bargraph(picGraph01, mclsGraph01.BargraphPercentValue)
 				If Not Single.IsNaN(.SmokeLevel(0)) Then
 					If MnuImperialToolStripMenuItem.Checked Then
@@ -246,7 +246,7 @@ Partial Public Class frmM06HTTSDisplay
 				
 				mclsGraph03.BargraphPointerLeft = Color.CornflowerBlue
 				mclsGraph03.BargraphPointerRight = Color.DarkBlue
-				mclsGraph03.BargraphPercentValue = mclsGraph03.BargraphConvertToPercent(.ValueComposite(1), 0, 100) 'it's scaled 0%...100%
+				mclsGraph03.BargraphPercentValue = mclsGraph03.BargraphConvertToPercent(.SmokelevelBargraph(1), 0, 100) 'it's scaled 0%...100%
 				mclsGraph03.Bargraph(picGraph03, mclsGraph03.BargraphPercentValue)
 				If Not Single.IsNaN(.SmokeLevel(1)) Then
 					If MnuImperialToolStripMenuItem.Checked Then

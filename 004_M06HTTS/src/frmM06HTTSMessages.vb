@@ -55,7 +55,7 @@ Public Class frmM06HTTSMessages
             .AllowUserToResizeColumns = True
             .AllowUserToOrderColumns = False
             'Fix Columwidths
-            .Columns.Item(0).Width = 0
+            .Columns.Item(0).Visible = False
             .Columns.Item(1).Width = 300
             .Columns.Item(2).Width = 20
             .Columns.Item(3).Width = 20

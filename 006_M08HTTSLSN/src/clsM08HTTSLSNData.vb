@@ -964,6 +964,96 @@ Public Class clsM08HTTSLSNData
 
 #Region "Methods"
     ''' <summary>
+    ''' Decodes one stamped status telegram. Returns 0 for a valid telegram and -1 when any field
+    ''' cannot be read or a detector block fails. Layout (this module's choice; multi-byte fields
+    ''' big-endian like the detector blocks). p is the index of the device number: 4 in an extended
+    ''' frame (aData(1) = &amp;HFF, L = 291), 2 in a short one.
+    '''   p+0       device number (8, 9, 20, 21, 28)
+    '''   p+1..p+2  mainboard software number, p+3 variant, p+4 version
+    '''   p+5       OEM label, p+6 mainboard configuration (bit n = MainboardConfig(n))
+    '''   p+7       number of detectors
+    '''   p+8, p+9  fan voltage, poti voltage in 0.1 V
+    '''   p+10, p+11 smoke bargraph in % (0..100), detector 1, detector 2
+    '''   p+12      LED power, p+13 LED fault (LedState: 0 off, 1 blinking, 2 on)
+    '''   p+14..16  LED main / pre / info alarm detector 1, p+17..19 the same for detector 2
+    '''   p+20, p+21 relays detector 1, 2: bit 0 main alarm, 1 pre alarm, 2 info alarm (1 = active),
+    '''             bit 3 fault relay (1 = normal, 0 = fault)
+    '''   p+22..23  mainboard flags active, p+24..25 saved, p+26..27 valid (bit n = flag n, see
+    '''             clsM08HTTSLSN.ErrorFlagsMainboard)
+    '''   p+28..31  detailed mainboard flags active, p+32..35 saved, p+36..39 valid
+    '''   p+40      reserved
+    '''   p+41      detector block 1 (125 bytes, DataDecoderDetectors), p+166 detector block 2
+    ''' </summary>
+    Friend Function DataDecoder(ByVal aData() As Byte) As Integer
+        Dim p As Integer
+        Dim i As Integer
+        Dim iFlags As Integer
+        Dim iSaved As Integer
+        Dim iValid As Integer
+        Dim lFlags As Long
+        Dim lSaved As Long
+        Dim lValid As Long
+
+        Try
+            DeviceData = aData
+            If aData(1) = &HFF Then
+                p = 4
+            Else
+                p = 2
+            End If
+            DeviceNumber = aData(p)
+
+            SoftwareNumberMainboard = aData(p + 1) * 256 + aData(p + 2)
+            SoftwareVariantMainboard = aData(p + 3)
+            SoftwareVersionMainboard = aData(p + 4)
+            SoftwareMainboard = Format(SoftwareNumberMainboard, "#0000") + "." + _
+                     Format(SoftwareVariantMainboard, "#00") + "." + Format(SoftwareVersionMainboard, "#000")
+            OEMLabel = aData(p + 5)
+            For i = 0 To 7
+                MainboardConfig(i) = ((aData(p + 6) >> i) And 1) <> 0
+            Next
+            NumberOfDetectors = aData(p + 7)
+            FanVoltage = aData(p + 8) / 10
+            PotiVoltage = aData(p + 9) / 10
+            LEDPower = aData(p + 12)
+            LEDFault = aData(p + 13)
+            For i = 0 To 1
+                SmokelevelBargraph(i) = aData(p + 10 + i)
+                LEDMainAlarm(i) = aData(p + 14 + 3 * i)
+                LEDPreAlarm(i) = aData(p + 15 + 3 * i)
+                LEDInfoAlarm(i) = aData(p + 16 + 3 * i)
+                RelayMainAlarm(i) = aData(p + 20 + i) And 1
+                RelayPreAlarm(i) = (aData(p + 20 + i) >> 1) And 1
+                RelayInfoAlarm(i) = (aData(p + 20 + i) >> 2) And 1
+                RelayFault(i) = (aData(p + 20 + i) >> 3) And 1
+            Next
+
+            iFlags = aData(p + 22) * 256 + aData(p + 23)
+            iSaved = aData(p + 24) * 256 + aData(p + 25)
+            iValid = aData(p + 26) * 256 + aData(p + 27)
+            For i = 0 To 15
+                ErrorFlagsMainboard(i) = ((iFlags >> i) And 1) <> 0
+                ErrorFlagsMainboardSaved(i) = ((iSaved >> i) And 1) <> 0
+                ErrorFlagsMainboardValid(i) = ((iValid >> i) And 1) <> 0
+            Next
+            lFlags = CLng(aData(p + 28)) << 24 Or CLng(aData(p + 29)) << 16 Or CLng(aData(p + 30)) << 8 Or aData(p + 31)
+            lSaved = CLng(aData(p + 32)) << 24 Or CLng(aData(p + 33)) << 16 Or CLng(aData(p + 34)) << 8 Or aData(p + 35)
+            lValid = CLng(aData(p + 36)) << 24 Or CLng(aData(p + 37)) << 16 Or CLng(aData(p + 38)) << 8 Or aData(p + 39)
+            For i = 0 To 31
+                ErrorFlagsMainboardDetailed(i) = ((lFlags >> i) And 1) <> 0
+                ErrorFlagsMainboardSavedDetailed(i) = ((lSaved >> i) And 1) <> 0
+                ErrorFlagsMainboardValidDetailed(i) = ((lValid >> i) And 1) <> 0
+            Next
+
+            If DataDecoderDetectors(aData, 0, p + 41) <> 0 Then Return (-1)
+            If DataDecoderDetectors(aData, 1, p + 166) <> 0 Then Return (-1)
+            Return (0)
+        Catch ex As Exception
+            Return (-1)
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Decodes one detector's status block starting at iOffset in vaData into slot iDetectorIndex
     ''' of the per-detector arrays. The block must reach at least iOffset + 124, the highest index
     ''' read. iDetectorIndex must be 0 or 1, matching the two-element arrays and the 01/02 flag

@@ -491,6 +491,7 @@ Partial Public Class frmM08HTTSLSNDisplay
 
                 'on user interaction only
                 If asParam.GetUpperBound(0) >= 0 Then DiagFileName = asParam(0)
+                If asParam.GetUpperBound(0) >= 0 Then msLoadedFileName = asParam(0)
                 ' CByte throws on non-numeric text or values above 255. The Catch then skips every
                 ' later parameter, as well as the decoding and autosave.
                 If asParam.GetUpperBound(0) >= 1 Then DiagLanguageId = CByte(asParam(1))

@@ -102,6 +102,11 @@ Partial Public Class frmM08HTTSLSNDisplay
     Private msLoadedFileName As String
 
     ''' <summary>
+    ''' Device number of the last decoded telegram; DataIn reruns SetHelp when it changes.
+    ''' </summary>
+    Private mLastDeviceNumber As Integer
+
+    ''' <summary>
     ''' Each of these language strings starts as Nothing and keeps its value until it is reassigned.
     ''' After a language switch, any string that is not refilled still shows the text of the
     ''' previous language.

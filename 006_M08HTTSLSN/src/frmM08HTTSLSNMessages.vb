@@ -31,7 +31,7 @@ Public Class frmM08HTTSLSNMessages
             .AllowUserToResizeColumns = True
             .AllowUserToOrderColumns = False
 
-            .Columns(0).Width = 0
+            .Columns(0).Visible = False
             .Columns(1).Width = 300
             .Columns(2).Width = 20
             .Columns(3).Width = 20
