@@ -92,6 +92,80 @@ Public Class clsM01HTPSData
 #End Region
 
 
+#Region "Friend Methods"
+    ''' <summary>
+    ''' Decodes one stamped status telegram of device 1 or 26 and then runs CalculateProperties.
+    ''' Returns 0 for a valid telegram, -1 otherwise (the display shows any non-zero result as
+    ''' invalid). DeviceNumber and DeviceData are set first, whatever the result.
+    ''' Frame: 02, L = 48, payload aData(2..49), time stamp aData(50..56), sum aData(57..58), so the
+    ''' stamped telegram has UBound 58. Payload layout (this module's choice; multi-byte fields
+    ''' little-endian like the detector blocks of M06HTTS), p = 2:
+    '''   p+0       device number (1, 26)
+    '''   p+1..4    serial number (UInt32)
+    '''   p+5       software number, p+6 variant, p+7 version
+    '''   p+8..9    smoke level counts, p+10..11 smoke alarm counts
+    '''   p+12..13  sensitivity in 0.001 %/m (500 = 0.500 %/m, 0 = no smoke detection)
+    '''   p+14..15  airflow counts, p+16..17 set point, p+18..19 lower limit, p+20..21 upper limit
+    '''   p+22..23  chamber counts, p+24..25 set point, p+26..27 lower limit, p+28..29 upper limit
+    '''   p+30, p+31 temperature: whole degrees + p+31 / 256 - 100 (125, 128 = 25.5 degC)
+    '''   p+32..33  DIL switches, bit n = DIL n (0..9)
+    '''   p+34      alarm delay (shown with the unit s), p+35..36 fault delay in s (UInt16)
+    '''   p+37..40  error flags active, p+41..44 saved (UInt32, bit n = flag n)
+    '''   p+45      LED power (1 on, 0 blinking), p+46 LED fault (0 off, 1 or 2 blinking, 3 on)
+    '''   p+47      relays: bit 0 relay 1 fault (1 = normal, 0 = fault), bit 1 relay 2 alarm (1 = alarm)
+    ''' Invalid: no array, another start byte, length byte or size, or a failing calculation.
+    ''' </summary>
+    Friend Function DataDecoder(ByVal aData() As Byte) As Integer
+        Const p As Integer = 2
+
+        Try
+            DeviceData = aData
+            DeviceNumber = aData(p)
+            If aData(0) <> 2 Or aData(1) <> 48 Or aData.GetUpperBound(0) <> 58 Then Return -1
+
+            SerialNumber = BitConverter.ToUInt32(aData, p + 1)
+            SoftwareNumber = aData(p + 5)
+            SoftwareVariant = aData(p + 6)
+            SoftwareVersion = aData(p + 7)
+            Software = Format(SoftwareNumber, "#0000") & "." & Format(SoftwareVariant, "#00") & "." & Format(SoftwareVersion, "#000")
+
+            SmokeLevelCounts = BitConverter.ToUInt16(aData, p + 8)
+            SmokeLevelAlarmCounts = BitConverter.ToUInt16(aData, p + 10)
+            Sensitivity = BitConverter.ToUInt16(aData, p + 12)
+            Airflow = BitConverter.ToUInt16(aData, p + 14)
+            AirflowSetPoint = BitConverter.ToUInt16(aData, p + 16)
+            AirflowLowerLimit = BitConverter.ToUInt16(aData, p + 18)
+            AirflowUpperLimit = BitConverter.ToUInt16(aData, p + 20)
+            ChamberValue = BitConverter.ToUInt16(aData, p + 22)
+            ChamberSetPoint = BitConverter.ToUInt16(aData, p + 24)
+            ChamberLowerLimit = BitConverter.ToUInt16(aData, p + 26)
+            ChamberUpperLimit = BitConverter.ToUInt16(aData, p + 28)
+            Temperature = CSng(aData(p + 30)) + CSng(aData(p + 31)) / 256.0F - 100.0F
+
+            For i As Integer = 0 To 9
+                DIL(i) = ((BitConverter.ToUInt16(aData, p + 32) >> i) And 1US) = 1US
+            Next
+            AlarmDelay = aData(p + 34)
+            FaultDelay = BitConverter.ToUInt16(aData, p + 35)
+
+            For i As Integer = 0 To 31
+                ErrorFlags(i) = ((BitConverter.ToUInt32(aData, p + 37) >> i) And 1UI) = 1UI
+                ErrorFlagsSaved(i) = ((BitConverter.ToUInt32(aData, p + 41) >> i) And 1UI) = 1UI
+            Next
+
+            LEDPower = aData(p + 45)
+            LEDFault = aData(p + 46)
+            Relay1Fault = aData(p + 47) And 1
+            Relay2Alarm = (aData(p + 47) >> 1) And 1
+
+            Return CalculateProperties()
+        Catch ex As Exception
+            Return -1
+        End Try
+    End Function
+#End Region
+
+
 #Region "Private Methods"
     ''' <summary>
     ''' Derives the Has* capability flags, percent values, LEDAlarm, fault and warning flags and
