@@ -1030,6 +1030,12 @@ Public Class clsTMuSData
     End Property
     Private mDeviceVoltage As String
 
+    ''' <summary>
+    ''' LED states (two bits each, see DecoderCmd04): 0 off, 1 on, 2 blinking, 3 normal on.
+    ''' </summary>
+    Friend Const LED_OFF As Byte = 0
+    Friend Const LED_NORMAL_ON As Byte = 3
+
     Friend Property LedPower() As Byte
         Get
             Return mLedPower
@@ -1447,6 +1453,38 @@ Public Class clsTMuSData
     End Property
     Private mParameterNumberFan As String
 
+    ''' <summary>
+    ''' Bit numbers of the ErrComMain words (index of ErrComMainActually / Saved / Valid). Bits 13,
+    ''' 14 and 27 to 31 carry no class.
+    ''' </summary>
+    Friend Enum EnumMainErrComClasses
+        Undervoltage = 0
+        ClockNotRunning = 1
+        AirflowSuppress = 2
+        DetectorUncalibrated = 3
+        DetectorIDChanged = 4
+        DetectorTypeChanged = 5
+        ParameterNumberIncompatible = 6
+        DetectorAnalysisNotReady = 7
+        DetectorCurrentLimit = 8
+        DetectorSendingLine = 9
+        DetectorReceivingLine = 10
+        DetectorCalibrationData = 11
+        DetectorOpticalChamber = 12
+        PlaughFault = 15
+        AirflowModuleNone = 16
+        AirflowVelocityHigh = 17
+        AirflowVelocityLow = 18
+        AirflowTemperatureHigh = 19
+        AirflowTemperatureLow = 20
+        FanSpeedControlLimit = 21
+        FanDefectStalled = 22
+        AirflowSensorBlocked = 23
+        PCBTemperature = 24
+        SensorChamberTemperature = 25
+        SensorChamberMissing = 26
+    End Enum
+
     ' Fehler
     Private mErrComMainActually(31) As Boolean
     Friend Property ErrComMainActually(ByVal iIndex As Integer) As Boolean
@@ -1650,6 +1688,10 @@ Public Class clsTMuSData
         End Set
     End Property
     Private mParameterNumberPattern As String
+
+    ''' <summary>Number of pattern history entries in reply 5, and size of the pattern lists.</summary>
+    Friend Const cdiPatHisIdxSize As Integer = 16
+    Friend Const cdiPatRecSize As Integer = 16
 
     Private mPatternIDIndex(15) As UInt16
     Friend Property PatternIDIndex(ByVal iIndex As Integer) As UInt16

@@ -8,7 +8,7 @@ Imports DIAG4.ClsDevice
 Partial Public Class frmGsOsa
     Inherits System.Windows.Forms.Form
 
-    Private gclsGsOsaData As New clsGsOsaData
+    Friend gclsGsOsaData As New clsGsOsaData
 
     Private mclsGraph01 As New clsGraph
 

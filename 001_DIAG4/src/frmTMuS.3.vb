@@ -954,5 +954,13 @@ Partial Public Class frmTMuS
 
     End Sub
 
+    ''' <summary>
+    ''' Lights the RX LED; tmrLED_RX turns it off again.
+    ''' </summary>
+    Private Sub Led_RX_On()
+        picLED_RX.BackColor = Color.Lime
+        tmrLED_RX.Enabled = True
+    End Sub
+
 
 End Class

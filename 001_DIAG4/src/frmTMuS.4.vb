@@ -1,7 +1,6 @@
 Partial Public Class frmTMuS
     Inherits System.Windows.Forms.Form
 
-    Friend Property SerialNumberChoosen() As UInteger
 
 #Region "-- generic show functions (includes also translation code) --"
 
@@ -278,9 +277,9 @@ Partial Public Class frmTMuS
             objTMuSData = gclsTMuSData
             ' Module types 23 and 25 select the detector and airflow labels; any other value gets
             ' the unknown label.
-            If objTMuSData.Cmd02_ModuleType(0) = 23 Then
+            If objTMuSData.Cmd02_DeviceNumberModule(0) = 23 Then
                 lblSoftwareDetectorLeg.Text = msDetectorModuleLabel
-            ElseIf objTMuSData.Cmd02_ModuleType(0) = 25 Then
+            ElseIf objTMuSData.Cmd02_DeviceNumberModule(0) = 25 Then
                 lblSoftwareDetectorLeg.Text = msAirflowModuleLabel
             Else
                 lblSoftwareDetectorLeg.Text = msUnknownModuleLabel
@@ -291,9 +290,9 @@ Partial Public Class frmTMuS
             lblSerialDetector.Text = CStr(objTMuSData.Cmd02_SerialNumberModule(0))
             lblParameterDetector.Text = objTMuSData.Cmd02_ParameterNumberModule(0)
 
-            If objTMuSData.Cmd02_ModuleType(1) = 23 Then
+            If objTMuSData.Cmd02_DeviceNumberModule(1) = 23 Then
                 lblSoftwareAirflowModuleLeg.Text = msDetectorModuleLabel
-            ElseIf objTMuSData.Cmd02_ModuleType(1) = 25 Then
+            ElseIf objTMuSData.Cmd02_DeviceNumberModule(1) = 25 Then
                 lblSoftwareAirflowModuleLeg.Text = msAirflowModuleLabel
             Else
                 lblSoftwareAirflowModuleLeg.Text = msUnknownModuleLabel

@@ -1,5 +1,5 @@
 Imports ixritia.FS.Hardware.MS.M01HTPS
-Imports ixritia.FS.Hardware.MS.M01HTPS.clsTMuSData
+Imports DIAG4.clsTMuSData
 
 Partial Public Class frmTMuS
     Inherits Form

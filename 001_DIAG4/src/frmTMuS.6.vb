@@ -851,6 +851,182 @@ Partial Public Class frmTMuS
 
     End Sub
 
+    ''' <summary>
+    ''' Switches the settings panel to user mode, the reverse of ShowSettingsDevice. Each user field
+    ''' gets the device's range first and then the device value: the sensitivity list holds the
+    ''' device's distinct sensitivities (in %/ft when imperial), the fault delay is split into
+    ''' minutes and seconds. A value the range refuses stops the filling; the view still switches.
+    ''' </summary>
+    Private Sub ShowSettingsUser()
+        Dim i As Integer
+
+        Try
+            With gclsTMuSData
+                Me.cboSensitivityUser.Items.Clear()
+                For i = 0 To 15
+                    If .AdjSensitivitiesSort(i) > 0 Then
+                        If MnuImperialToolStripMenuItem.Checked Then
+                            Me.cboSensitivityUser.Items.Add(ObsConverter(CSng(.AdjSensitivitiesSort(i) / 1000), False))
+                        Else
+                            Me.cboSensitivityUser.Items.Add(Format(.AdjSensitivitiesSort(i) / 1000, "#0.000"))
+                        End If
+                    End If
+                Next
+                If MnuImperialToolStripMenuItem.Checked Then
+                    Me.cboSensitivityUser.SelectedIndex = Me.cboSensitivityUser.Items.IndexOf(ObsConverter(CSng(.AdjSensitivity), False))
+                Else
+                    Me.cboSensitivityUser.SelectedIndex = Me.cboSensitivityUser.Items.IndexOf(.AdjSensitivity)
+                End If
+
+                Me.numAlarmDelayUser.Minimum = .AdjAlarmDelayMin
+                Me.numAlarmDelayUser.Maximum = .AdjAlarmDelayMax
+                Me.numAlarmDelayUser.Value = .AdjAlarmDelay
+
+                Me.numAnalysisLevelUser.Minimum = .AdjAnalysisLimitMin
+                Me.numAnalysisLevelUser.Maximum = .AdjAnalysisLimitMax
+                Me.numAnalysisLevelUser.Value = .AdjAnalysisLimit
+
+                Me.numAirflowThresholdUser.Minimum = .AdjAirflowLimitMin
+                Me.numAirflowThresholdUser.Maximum = .AdjAirflowLimitMax
+                Me.numAirflowThresholdUser.Value = .AdjAirflowLimit
+
+                Me.numFaultDelayMinutesUser.Minimum = .AdjFaultDelayMin \ 60
+                Me.numFaultDelayMinutesUser.Maximum = .AdjFaultDelayMax \ 60
+                Me.numFaultDelayMinutesUser.Value = .AdjFaultDelay \ 60
+                Me.numFaultDelaySecondsUser.Value = .AdjFaultDelay Mod 60
+
+                Me.chkFaultLatchUser.Checked = .AdjFaultLatch
+                Me.chkLogicSensUser.Checked = .AdjLogicSens
+                Me.chkDynamicAirflowUser.Checked = .AdjDynamicAirflow
+                Me.chkPatternDetectionUser.Checked = .AdjPatternDetection
+                Me.chkPatternDetectionPermUser.Checked = .AdjPatternDetectionPerm
+                Me.chkPatternRelayModulUser.Checked = (.RelayModuleCount <> .RelayModuleCountMin)
+            End With
+        Catch ex As Exception
+
+        End Try
+
+        mbDeviceSettingsUserMode = True
+
+        Me.lblSensitivity.Visible = False
+        Me.lblAlarmDelay.Visible = False
+        Me.lblAnalysisLevel.Visible = False
+        Me.lblAirflowThreshold.Visible = False
+        Me.lblFaultDelayMinutes.Visible = False
+        Me.lblFaultDelaySeconds.Visible = False
+        Me.chkFaultLatch.Visible = False
+        Me.chkLogicSens.Visible = False
+        Me.chkDynamicAirflow.Visible = False
+        Me.chkPatternDetection.Visible = False
+        Me.chkPatternDetectionPerm.Visible = False
+        Me.chkPatternRelayModul.Visible = False
+        Me.btnSettingsUser.Visible = False
+
+        Me.cboSensitivityUser.Visible = True
+        Me.numAlarmDelayUser.Visible = True
+        Me.numAnalysisLevelUser.Visible = True
+        Me.numAirflowThresholdUser.Visible = True
+        Me.numFaultDelayMinutesUser.Visible = True
+        Me.numFaultDelaySecondsUser.Visible = True
+        Me.chkFaultLatchUser.Visible = True
+        Me.chkLogicSensUser.Visible = True
+        Me.chkDynamicAirflowUser.Visible = True
+        Me.chkPatternDetectionUser.Visible = True
+        Me.chkPatternDetectionPermUser.Visible = True
+        Me.chkPatternRelayModulUser.Visible = True
+        Me.btnSettingsSave.Visible = True
+        Me.btnSettingsCancel.Visible = True
+        Me.btnSettingsStandard.Visible = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Switches the airflow settings to device mode: the user fields and the Save, Cancel and
+    ''' Standard buttons are hidden, the device value labels and btnSettingsAirflowUser are shown.
+    ''' </summary>
+    Private Sub ShowSettingsAirflowDevice()
+
+        mbAirflowSettingsUserMode = False
+
+        Me.numGeoHeightUser.Visible = False
+        Me.numAirPressureUser.Visible = False
+        Me.cboFanLevelUser.Visible = False
+        Me.btnSettingsAirflowSave.Visible = False
+        Me.btnSettingsAirflowCancel.Visible = False
+        Me.btnSettingsAirflowStandard.Visible = False
+
+        Me.lblGeoHeight.Visible = True
+        Me.lblAirPressure.Visible = True
+        Me.lblFanLevel.Visible = True
+        Me.btnSettingsAirflowUser.Visible = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Switches the airflow settings to user mode, ranges first and then the device values. The fan
+    ''' level list holds level n + 1 for each set bit n of AdjFanLevelsAvailable (bit 0 = level 1),
+    ''' as numbers. An invalid stored air pressure leaves that field as it was.
+    ''' </summary>
+    Private Sub ShowSettingsAirflowUser()
+        Dim i As Integer
+
+        Try
+            With gclsTMuSData
+                Me.numGeoHeightUser.Minimum = .AdjAltitudeMin
+                Me.numGeoHeightUser.Maximum = .AdjAltitudeMax
+                Me.numGeoHeightUser.Value = .AdjAltitude
+
+                Me.cboFanLevelUser.Items.Clear()
+                For i = 0 To 15
+                    If .AdjFanLevelsAvailable(i) Then
+                        Me.cboFanLevelUser.Items.Add(i + 1)
+                    End If
+                Next
+                Me.cboFanLevelUser.SelectedIndex = Me.cboFanLevelUser.Items.IndexOf(CInt(.AdjFanLevel))
+
+                Me.numAirPressureUser.Minimum = .AdjAirPressureMin
+                Me.numAirPressureUser.Maximum = .AdjAirPressureMax
+                If Not Single.IsNaN(.AdjAirPressure) And Not Single.IsInfinity(.AdjAirPressure) Then
+                    Me.numAirPressureUser.Value = CDec(.AdjAirPressure)
+                End If
+            End With
+        Catch ex As Exception
+
+        End Try
+
+        mbAirflowSettingsUserMode = True
+
+        Me.lblGeoHeight.Visible = False
+        Me.lblAirPressure.Visible = False
+        Me.lblFanLevel.Visible = False
+        Me.btnSettingsAirflowUser.Visible = False
+
+        Me.numGeoHeightUser.Visible = True
+        Me.numAirPressureUser.Visible = True
+        Me.cboFanLevelUser.Visible = True
+        Me.btnSettingsAirflowSave.Visible = True
+        Me.btnSettingsAirflowCancel.Visible = True
+        Me.btnSettingsAirflowStandard.Visible = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Switches the settings of relay module iModule between device view and user view (only
+    ''' module 1 has settings buttons): in user view Save, Cancel and Standard show instead of User.
+    ''' The relay event check boxes stay disabled in both views.
+    ''' </summary>
+    Private Sub ShowSettingsRelay(ByVal iModule As Integer, ByVal bUserMode As Boolean)
+
+        Select Case iModule
+            Case 1
+                Me.btnSettingsRelays1Save.Visible = bUserMode
+                Me.btnSettingsRelays1Cancel.Visible = bUserMode
+                Me.btnSettingsRelays1Standard.Visible = bUserMode
+                Me.btnSettingsRelays1User.Visible = Not bUserMode
+        End Select
+
+    End Sub
+
 #End Region
 
 End Class

@@ -7,6 +7,33 @@ Partial Public Class frmTMuS
     Inherits System.Windows.Forms.Form
 
 #Region "Context Menu"
+    ''' <summary>
+    ''' Closes the window; FormClosing asks first while a settings page is in user mode, and
+    ''' FormClosed ends the program.
+    ''' </summary>
+    Private Sub MnuCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuCloseToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the XML file of SaveXMLData under a name the user picks, preset as AutoSaveXML names
+    ''' it (MultiSens_serial_yyyyMMdd.di4) in the autosave folder.
+    ''' </summary>
+    Private Sub MnuSaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuSaveToolStripMenuItem.Click
+        Using dlgSave As New SaveFileDialog
+            dlgSave.InitialDirectory = My.Forms.frmMain.gsDiag4UserDirAutoSave
+            dlgSave.FileName = "MultiSens" & "_" & CStr(gclsTMuSData.SerialNumber) & "_" & Format(Now, "yyyyMMdd") & ".di4"
+            dlgSave.Filter = "DIAG4 (*.di4)|*.di4"
+            If dlgSave.ShowDialog() = DialogResult.OK Then
+                SaveXMLData(dlgSave.FileName, False)
+            End If
+        End Using
+    End Sub
+
+    Private Sub MnuLoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuLoadToolStripMenuItem.Click
+        frmMain.LoadDeviceDataFile("")
+    End Sub
+
     Private Sub MnuCreateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MnuCreateToolStripMenuItem.Click
         Dim Index As Integer
 

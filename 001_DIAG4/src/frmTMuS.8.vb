@@ -56,6 +56,12 @@ Partial Public Class frmTMuS
         End Try
     End Sub
 
+    Private Sub tmrLED_RX_Tick(sender As Object, e As EventArgs) Handles tmrLED_RX.Tick
+        ' Led_RX_On lights the LED and starts this timer; the first tick turns both off again.
+        picLED_RX.BackColor = Color.White
+        tmrLED_RX.Enabled = False
+    End Sub
+
     ''' <summary>
     ''' Only LEDs with state 2, and the airflow-init marker when its value is 1, are toggled; all
     ''' others are left untouched by this handler. Each colour lasts one tick, so a full blink takes
@@ -234,6 +240,14 @@ Partial Public Class frmTMuS
         ShowSettingsDevice()
         ' Stops the polling as well, since the device view is already shown.
         tmrValidateDeviceSettings.Enabled = False
+    End Sub
+
+    Private Sub btnSettingsRelays1User_Click(sender As System.Object, e As System.EventArgs) Handles btnSettingsRelays1User.Click
+        ShowSettingsRelay(1, True)
+    End Sub
+
+    Private Sub btnSettingsRelays1Cancel_Click(sender As System.Object, e As System.EventArgs) Handles btnSettingsRelays1Cancel.Click
+        ShowSettingsRelay(1, False)
     End Sub
 
     Private Sub btnSettingsStandard_Click(sender As System.Object, e As System.EventArgs) Handles btnSettingsStandard.Click

@@ -56,6 +56,10 @@ Partial Public Class frmTMuS
     Const ON_ As String = "X"
     Const OFF As String = "-"
 
+    'Return values of the ShowCommand functions
+    Const gERR_NO As Integer = 0
+    Const gERR_OW_ERR As Integer = -1
+
     'Global objects
     'Global modul variables
     Private mbytCmdReceived As Byte
