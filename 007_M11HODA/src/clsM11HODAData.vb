@@ -826,6 +826,92 @@ Public Class clsM11HODAData
 
 #Region "Method"
     ''' <summary>
+    ''' Decodes a stamped status telegram (short frame 02, L = 79, payload, sum; 83 bytes on the
+    ''' wire, UBound 89 after the host's time stamp). Indices are into the stamped array;
+    ''' multi-byte fields are big-endian, Int16 signed unless marked U:
+    ''' 2 device (17 or 18); 3-6 serial U32; 7-8 software number U16; 9 variant; 10 version;
+    ''' 11-12 O2 value 0.01 Vol%; 13-14 O2 calibration value; 15-16 heating voltage mV;
+    ''' 17-18 shunt voltage mV; 19 PWM; 20-21 actual and 22-23 set heating resistor;
+    ''' 24-25 heating current mA; 26-27 sensor power; 28-29 DAC release value;
+    ''' 30 range (1 = 0.1-22, 2 = 10-22 Vol%); 31-34 runtime h U32; 35-38 runtime saved h U32;
+    ''' 39 LED power (0 = lit); 40 LED O2 measuring (0 = measurement off); 41 LED fault (0 off,
+    ''' 3 on); 42 fault relay (0 = dropped, fault);
+    ''' 43 mode bits (0 calibration, 1 heating up, 2 normal operation);
+    ''' 44-45 current status word, 46-47 saved status word (bit n = ErrorFlagsCom(n): 0 airflow too
+    ''' large, 1 too small, 2 program fault, 3 air pressure, 4 airflow limit, 5 airflow measurement
+    ''' defect, 8 O2 measurement, 9 O2 measurement defect); 48-49 airflow, 50-51 set point,
+    ''' 52-53 lower and 54-55 upper limit; 56-57 temperature 0.1 degC; 58-59, 60-61, 62-63 AD
+    ''' values compressive stress, PT100, shunt U16; 64 DIL bits 0-3; 65-66 fault delay s U16;
+    ''' 67-68 heating-up time s U16; 69-70 calibration gas concentration U16; 71 cell 1 or 2;
+    ''' 72-80 reserved. Returns 0 when valid; -1 wrong size, -2 wrong header, -3 unknown device,
+    ''' -4 when the derived values failed.
+    ''' </summary>
+    Friend Function DataDecoder(aData() As Byte) As Integer
+        If aData Is Nothing OrElse aData.GetUpperBound(0) <> 89 Then Return -1
+        If aData(0) <> 2 OrElse aData(1) <> 79 Then Return -2
+        If aData(2) <> 17 AndAlso aData(2) <> 18 Then Return -3
+
+        DeviceNumber = aData(2)
+        DeviceData = aData
+        SerialNumber = CUInt(U16(aData, 3)) << 16 Or CUInt(U16(aData, 5))
+        SoftwareNumber = CUShort(U16(aData, 7))
+        SoftwareVariant = aData(9)
+        SoftwareVersion = aData(10)
+        O2Value = S16(aData, 11)
+        O2CalibrationValue = S16(aData, 13)
+        HeatingVoltage = S16(aData, 15)
+        ShuntVoltage = S16(aData, 17)
+        PwmValue = aData(19)
+        ActualHeatingResistor = S16(aData, 20)
+        SetHeatingResistor = S16(aData, 22)
+        HeatingCurrent = S16(aData, 24)
+        SensorPower = S16(aData, 26)
+        DacReleaseValue = S16(aData, 28)
+        RangeDetection = aData(30)
+        RuntimeActual = CUInt(U16(aData, 31)) << 16 Or CUInt(U16(aData, 33))
+        RuntimeSave = CUInt(U16(aData, 35)) << 16 Or CUInt(U16(aData, 37))
+        LEDPower = aData(39)
+        LEDO2Measuring = aData(40)
+        LEDFault = aData(41)
+        Relay = aData(42)
+        Calibration = aData(43) And 1
+        HeatingUp = (aData(43) >> 1) And 1
+        NormalOperation = (aData(43) >> 2) And 1
+        For i As Integer = 0 To 15
+            mErrorFlagsCom(i) = ((U16(aData, 44) >> i) And 1) = 1
+            mErrorFlagsSavedCom(i) = ((U16(aData, 46) >> i) And 1) = 1
+        Next
+        Airflow = S16(aData, 48)
+        AirflowSetPoint = S16(aData, 50)
+        AirflowLowerLimit = S16(aData, 52)
+        AirflowUpperLimit = S16(aData, 54)
+        Temperature = CSng(S16(aData, 56) / 10)
+        AdValueCompressiveStress = U16(aData, 58)
+        AdValuePT100 = U16(aData, 60)
+        AdValueShunt = U16(aData, 62)
+        For i As Integer = 0 To 3
+            mDIL(i) = ((aData(64) >> i) And 1) = 1
+        Next
+        FaultDelay = U16(aData, 65)
+        StartUp = U16(aData, 67)
+        CalibrationGasConcentration = U16(aData, 69)
+        Cell1Or2 = aData(71)
+
+        If CalculateProperties() <> 0 Then Return -4
+        Return 0
+    End Function
+
+    Private Shared Function U16(a() As Byte, i As Integer) As Integer
+        Return CInt(a(i)) * 256 + a(i + 1)
+    End Function
+
+    Private Shared Function S16(a() As Byte, i As Integer) As Integer
+        Dim v As Integer = U16(a, i)
+        If v > 32767 Then v -= 65536
+        Return v
+    End Function
+
+    ''' <summary>
     ''' Derives IsPointDetector, AirFlowPercent and the separate fault indicators from the raw
     ''' values and status bits. Returns 0 on success and -1 if any exception occurred.
     ''' </summary>
@@ -938,23 +1024,23 @@ Public Class clsM11HODAData
             ' All bits are read into locals first and the properties are written together
             ' afterwards, so if reading throws, none of the fault properties change.
             ' AirFlowPercent and IsPointDetector may still have been updated before that point.
-            ErrProgramFault = errProgramFault
-            ErrO2Measurement = errO2Measurement
-            ErrO2measurementDamaged = errO2measurementDamaged
-            ErrAirflowTooLarge = errAirflowTooLarge
-            ErrAirflowTooSmall = errAirflowTooSmall
-            ErrAirflowLimit = errAirflowLimit
-            ErrAirflowMeasurementDamaged = errAirflowMeasurementDamaged
-            ErrAirPressure = errAirPressure
+            Me.ErrProgramFault = errProgramFault
+            Me.ErrO2Measurement = errO2Measurement
+            Me.ErrO2measurementDamaged = errO2measurementDamaged
+            Me.ErrAirflowTooLarge = errAirflowTooLarge
+            Me.ErrAirflowTooSmall = errAirflowTooSmall
+            Me.ErrAirflowLimit = errAirflowLimit
+            Me.ErrAirflowMeasurementDamaged = errAirflowMeasurementDamaged
+            Me.ErrAirPressure = errAirPressure
 
-            ErrProgramFaultSaved = errProgramFaultSaved
-            ErrO2MeasurementSaved = errO2MeasurementSaved
-            ErrO2measurementDamagedSaved = errO2measurementDamagedSaved
-            ErrAirflowTooLargeSaved = errAirflowTooLargeSaved
-            ErrAirflowTooSmallSaved = errAirflowTooSmallSaved
-            ErrAirflowLimitSaved = errAirflowLimitSaved
-            ErrAirflowMeasurementDamagedSaved = errAirflowMeasurementDamagedSaved
-            ErrAirPressureSaved = errAirPressureSaved
+            Me.ErrProgramFaultSaved = errProgramFaultSaved
+            Me.ErrO2MeasurementSaved = errO2MeasurementSaved
+            Me.ErrO2measurementDamagedSaved = errO2measurementDamagedSaved
+            Me.ErrAirflowTooLargeSaved = errAirflowTooLargeSaved
+            Me.ErrAirflowTooSmallSaved = errAirflowTooSmallSaved
+            Me.ErrAirflowLimitSaved = errAirflowLimitSaved
+            Me.ErrAirflowMeasurementDamagedSaved = errAirflowMeasurementDamagedSaved
+            Me.ErrAirPressureSaved = errAirPressureSaved
         Catch ex As Exception
             ' Any exception is turned into -1; the exception itself is not kept.
             iReturnCode = -1
