@@ -623,12 +623,16 @@ Partial Public Class frmMain
     Private Sub tmrRXDelay_Tick(sender As System.Object, e As System.EventArgs) Handles tmrRXDelay.Tick
 
         'triggers with a delay when no new data is received to complete the current telegram and process the data
+        ' Mono never raises DataReceived: bytes buffered since the last tick count as an arrival.
+        Static iBytesToRead As Integer
+        If objSerialPort.IsOpen AndAlso objSerialPort.BytesToRead > iBytesToRead Then objSerialPort_DataReceived(Nothing, Nothing)
         If tmrRXDelay.Tag = 0 And mbDataReceived = True Then
             mbDataReceived = False
             RcvDataGet()
         Else
             tmrRXDelay.Tag = 0
         End If
+        iBytesToRead = If(objSerialPort.IsOpen, objSerialPort.BytesToRead, 0)
 
     End Sub
 
@@ -1557,6 +1561,16 @@ Partial Public Class frmMain
                     tmrDeviceSearch.Enabled = False
                     tmrBlankCommand.Tag = 0
 
+                Case 24         ' ***! 24 = TMuS ***!
+                    If aData.GetUpperBound(0) < 18 Then
+                        Exit Sub
+                    End If
+                    miDeviceNumber = iDeviceNumber
+                    Led_RX_On()
+                    frmTMuS.DataIn(aData, aParam)
+                    tmrDeviceSearch.Enabled = False
+                    tmrBlankCommand.Tag = 0
+
                 Case 26         ' ***! 26 = TFS aka 1HTPS_TFS_Controller ***!
                     If Not aData.GetUpperBound(0) = 58 Then
                         Exit Sub
@@ -1923,6 +1937,7 @@ Partial Public Class frmMain
         Dim aLogArray2 = e.StringArray2
         Dim sLogValue3 = e.StringValue3
         Dim lngLogValue = e.LongValue
+        frmLog.LogData(sLogValue1, sLogValue2, iLogValue, aLogArray1, aLogArray2, sLogValue3, lngLogValue)
     End Sub
     Private Sub mM01HDisplay_evMakeDataTX(ByVal sender As Object, ByVal e As M01HTPS.clsCommonEventArgs) Handles mM01HDisplay.evMakeDataTX
         ' 01HTPS transmit call
@@ -2000,6 +2015,7 @@ Partial Public Class frmMain
         Dim aLogArray2 = e.StringArray2
         Dim sLogValue3 = e.StringValue3
         Dim lngLogValue = e.LongValue
+        frmLog.LogData(sLogValue1, sLogValue2, iLogValue, aLogArray1, aLogArray2, sLogValue3, lngLogValue)
     End Sub
     Private Sub mM06HDisplay_evMakeDataTX(ByVal sender As Object, ByVal e As M06HTTS.clsCommonEventArgs) Handles mM06HDisplay.evMakeDataTX
         ' 06HTTS transmit call
@@ -2069,6 +2085,7 @@ Partial Public Class frmMain
         Dim aLogArray2 = e.StringArray2
         Dim sLogValue3 = e.StringValue3
         Dim lngLogValue = e.LongValue
+        frmLog.LogData(sLogValue1, sLogValue2, iLogValue, aLogArray1, aLogArray2, sLogValue3, lngLogValue)
     End Sub
     Private Sub mM11HDisplay_evMakeDataTX(ByVal sender As Object, ByVal e As M11HODA.clsCommonEventArgs) Handles mM11HDisplay.evMakeDataTX
         ' 11HODA transmit call
@@ -2196,6 +2213,7 @@ Partial Public Class frmMain
         Dim aLogArray2 = e.StringArray2
         Dim sLogValue3 = e.StringValue3
         Dim lngLogValue = e.LongValue
+        frmLog.LogData(sLogValue1, sLogValue2, iLogValue, aLogArray1, aLogArray2, sLogValue3, lngLogValue)
     End Sub
     Private Sub mM08HDisplay_evMakeDataTX(ByVal sender As Object, ByVal e As M08HTTSLSN.clsCommonEventArgs) Handles mM08HDisplay.evMakeDataTX
         ' 08HTTSLSN transmit call
@@ -2242,6 +2260,10 @@ Partial Public Class frmMain
 
 #Region "Show Log"
     Friend Sub ShowLog()
+        ' The default instance is the one logger window; frmLog_FormClosed clears the flag.
+        frmLog.Show()
+        frmLog.BringToFront()
+        gblnLogOpen = True
     End Sub
 #End Region
 

@@ -6,6 +6,14 @@ Public Class clsCommonRes
 
     Private Const FEET_PER_METER As Double = 3.28083
 
+    ' Culture numbers as stored in the settings and handed to the displays.
+    Public Const M_LANGUAGE_DE As Integer = 1
+    Public Const M_LANGUAGE_EN As Integer = 2
+    Public Const M_LANGUAGE_FR As Integer = 3
+    Public Const M_LANGUAGE_PL As Integer = 4
+    Public Const M_LANGUAGE_RU As Integer = 5
+    Public Const M_LANGUAGE_NL As Integer = 15
+
     Public Function GetVersion() As String
         Return ("V1.00.00")
     End Function
