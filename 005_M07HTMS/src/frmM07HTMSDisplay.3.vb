@@ -254,6 +254,7 @@ Partial Public Class frmM07HTMSDisplay
 
                 'Sonderbehandlung TX falls !!!
                 If asParam.GetUpperBound(0) >= 0 Then Me.DiagFileName = asParam(0)
+                If asParam.GetUpperBound(0) >= 0 Then msLoadedFileName = asParam(0)
                 ' Entries 0 to 3 are optional and applied only when present. CByte throws on
                 ' non-numeric text, and that exception ends in the Catch.
                 If asParam.GetUpperBound(0) >= 1 Then Me.DiagLanguageId = CByte(asParam(1))
@@ -364,8 +365,12 @@ Partial Public Class frmM07HTMSDisplay
 
         ' BitConverter returns the lowest byte first on little-endian Windows, so copying indices
         ' 3 to 0 sends the serial number high byte first. For example, 0x01020304 goes out as 01
-        ' 02 03 04.
-        abytSerialNumber = BitConverter.GetBytes(mclsM07HTMSData.SerialNumber)
+        ' 02 03 04. Subcommand 1 goes to the serial chosen by the device search.
+        If mbytCmdNext = 1 Then
+            abytSerialNumber = BitConverter.GetBytes(SerialNumberChoosen)
+        Else
+            abytSerialNumber = BitConverter.GetBytes(mclsM07HTMSData.SerialNumber)
+        End If
         abytData(2) = abytSerialNumber(3)
         abytData(3) = abytSerialNumber(2)
         abytData(4) = abytSerialNumber(1)

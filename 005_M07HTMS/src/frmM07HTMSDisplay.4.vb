@@ -291,7 +291,7 @@ Partial Public Class frmM07HTMSDisplay
     End Sub
 
     ''' <summary>
-    ''' Sends the pre-selection time and the current fan field values, then starts the airflow
+    ''' Sends the pre-selection time and the current fan field values, then starts the localization
     ''' validation timer.
     ''' </summary>
     Private Sub SendCommand_LocalizingStartTimeMeasure(ByVal bytCmd As Byte)
@@ -328,7 +328,7 @@ Partial Public Class frmM07HTMSDisplay
                 bytDataTx(12) = 255
 
                 RaiseEvent evMakeDataTX(bytDataTx, True)
-                tmrValidateAirflowSettings.Enabled = True
+                tmrValidateLocalizationSettings.Enabled = True
             End With
 
         Catch exp As Exception
@@ -370,7 +370,7 @@ Partial Public Class frmM07HTMSDisplay
                 bytDataTx(12) = CByte(0)
 
                 RaiseEvent evMakeDataTX(bytDataTx, True)
-                tmrValidateAirflowSettings.Enabled = True
+                tmrValidateLocalizationSettings.Enabled = True
             End With
 
         Catch exp As Exception

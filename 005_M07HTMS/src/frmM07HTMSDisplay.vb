@@ -150,9 +150,7 @@ Partial Public Class frmM07HTMSDisplay
     ''' </summary>
     Friend gsDiag4UserDirAutoSave As String
 
-    'Variablen für die Übersetzungstexte, welche aus dem Langue-File geholt werden
-    Private msLang_On, msLang_Off, msLang_Receive, msLang_ReceiveInvalid, msLang_PrintDate, msLang_Small, msLang_Medium, msLang_Large _
-            , msLang_VeryLarge, msLang_frmReportCommentHeadline As String
+    'Variablen für die Übersetzungstexte, welche aus dem Langue-File geholt werden: frmM07HTMSDisplay.2.vb
     Private mbytCmdReceived As Byte
     Private mbytCmdNext As Byte
     Private mbytCmdUser As Byte
