@@ -4,9 +4,10 @@
 #   stubs/run-live.sh [payload file]        default: stubs/device/samples/dev22.txt
 #   (no display: xvfb-run -a stubs/run-live.sh ...; DEVICE_LOG=file sends the stand-in's lines there)
 # Starts socat (one end linked as COM1 in a fresh working directory, where DIAG4 runs; the other end
-# for the stand-in), builds the modem-line shim (gcc) and the stand-in when missing, starts the
-# stand-in with the payload file, then DIAG4 with the shim preloaded. DIAG4's COM port setting must
-# be 1 (the default). When DIAG4 ends, the stand-in and socat are stopped.
+# for the stand-in), builds the modem-line shim (gcc; again when its source is newer) and the
+# stand-in when missing, starts the stand-in with the payload file, then DIAG4 with the shim
+# preloaded (it reports DTR changes on stderr as "ptyshim: DTR on/off"). DIAG4's COM port setting
+# must be 1 (the default). When DIAG4 ends, the stand-in and socat are stopped.
 set -e
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 PAYLOAD=$(realpath "${1:-$ROOT/stubs/device/samples/dev22.txt}")
@@ -16,7 +17,7 @@ EXE=$ROOT/001_DIAG4/src/bin/Debug/DIAG4.exe
 export MONO_IOMAP=all
 
 [ -f "$EXE" ] || { echo "DIAG4 is not built: dotnet build $ROOT/001_DIAG4/src/DIAG4.vbproj" >&2; exit 1; }
-if [ ! -f "$SHIM" ]; then
+if [ ! "$SHIM" -nt "$ROOT/stubs/serial/ptyshim.c" ]; then
     mkdir -p "$(dirname "$SHIM")"
     gcc -shared -fPIC -o "$SHIM" "$ROOT/stubs/serial/ptyshim.c" -ldl
 fi
