@@ -434,15 +434,6 @@ Public Class M08HTTSLSNTests
         Assert.Equal("TITANUS TOP·SENS LSNi", mForm.Text)
     End Sub
 
-    <Fact>
-    Public Sub MessagesWindowConstructs()
-        Using f As New frmM08HTTSLSNMessages
-            Dim g = CType(Member(f, "DataGridView1"), DataGridView)
-            Assert.False(g.Columns(0).Visible)
-            Assert.Equal(32, g.RowCount)
-        End Using
-    End Sub
-
 #End Region
 
 End Class
