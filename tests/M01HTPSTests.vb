@@ -49,16 +49,6 @@ Public Class M01HTPSTests
         Return mLog.LastOrDefault(Function(x) x.Key = sName).Value
     End Function
 
-    Private Shared Function Member(o As Object, sName As String) As Object
-        Dim pi = o.GetType().GetProperty(sName, BF)
-        If pi IsNot Nothing Then Return pi.GetValue(o, Nothing)
-        Return o.GetType().GetField(sName, BF).GetValue(o)
-    End Function
-
-    Private Shared Sub Raise(o As Object, sMethod As String, e As EventArgs)
-        o.GetType().GetMethod(sMethod, BF).Invoke(o, New Object() {e})
-    End Sub
-
     Private Function C(sName As String) As Control
         Return CType(Member(mForm, sName), Control)
     End Function

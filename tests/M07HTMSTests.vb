@@ -39,12 +39,6 @@ Public Class M07HTMSTests
 
 #Region "Helpers"
 
-    Private Shared Function Member(o As Object, sName As String) As Object
-        Dim pi = o.GetType().GetProperty(sName, BF)
-        If pi IsNot Nothing Then Return pi.GetValue(o, Nothing)
-        Return o.GetType().GetField(sName, BF).GetValue(o)
-    End Function
-
     Private Shared Function Invoke(o As Object, sMethod As String, ParamArray a() As Object) As Object
         Return o.GetType().GetMethod(sMethod, BF).Invoke(o, a)
     End Function

@@ -52,16 +52,6 @@ Public Class M08HTTSLSNTests
         Return mLog.LastOrDefault(Function(x) x.Key = sName).Value
     End Function
 
-    Private Shared Function Member(o As Object, sName As String) As Object
-        Dim pi = o.GetType().GetProperty(sName, BF)
-        If pi IsNot Nothing Then Return pi.GetValue(o, Nothing)
-        Return o.GetType().GetField(sName, BF).GetValue(o)
-    End Function
-
-    Private Shared Sub Raise(o As Object, sMethod As String, e As EventArgs)
-        o.GetType().GetMethod(sMethod, BF).Invoke(o, New Object() {e})
-    End Sub
-
     Private Function C(sName As String) As Control
         Return CType(Member(mForm, sName), Control)
     End Function
@@ -76,12 +66,6 @@ Public Class M08HTTSLSNTests
 
     Private Sub Click(sName As String)
         Raise(Member(mForm, sName), "OnClick", EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub Paint(ctl As Control)
-        Using b As New Bitmap(10, 10), g = Graphics.FromImage(b)
-            Raise(ctl, "OnPaint", New PaintEventArgs(g, New Rectangle(0, 0, 10, 10)))
-        End Using
     End Sub
 
     ''' <summary>Top of an alarm mark frame at iPct % (the bargraph geometry depends on the font scaling).</summary>

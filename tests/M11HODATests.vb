@@ -50,12 +50,6 @@ Public Class M11HODATests
         Return mLog.LastOrDefault(Function(x) x.Key = sName).Value
     End Function
 
-    Private Shared Function Member(o As Object, sName As String) As Object
-        Dim pi = o.GetType().GetProperty(sName, BF)
-        If pi IsNot Nothing Then Return pi.GetValue(o, Nothing)
-        Return o.GetType().GetField(sName, BF).GetValue(o)
-    End Function
-
     Private Function C(sName As String) As Control
         Return CType(Member(mForm, sName), Control)
     End Function
