@@ -241,7 +241,7 @@ Partial Class frmMain
         Me.lblStartScreenPrgDescription.BackColor = System.Drawing.Color.Transparent
         Me.lblStartScreenPrgDescription.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStartScreenPrgDescription.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(147, Byte), Integer), CType(CType(98, Byte), Integer))
-        Me.lblStartScreenPrgDescription.Location = New System.Drawing.Point(12, 815)
+        Me.lblStartScreenPrgDescription.Location = New System.Drawing.Point(12, 390)
         Me.lblStartScreenPrgDescription.Name = "lblStartScreenPrgDescription"
         Me.lblStartScreenPrgDescription.Size = New System.Drawing.Size(371, 15)
         Me.lblStartScreenPrgDescription.TabIndex = 20
