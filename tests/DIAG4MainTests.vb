@@ -192,7 +192,8 @@ Public Class DIAG4MainTests
         Dim d = C(mMain, "lblStartScreenPrgDescription")
         Assert.Equal(Txt(14), d.Text)
         Assert.True(mMain.ClientRectangle.Contains(d.Bounds), "description inside the start screen")
-        Dim v = mAsm.GetName().Version
+        ' My.Application.Info reads the entry assembly: DIAG4.exe in the program, the test host here
+        Dim v = If(Assembly.GetEntryAssembly(), mAsm).GetName().Version
         Assert.Equal("V" & v.Major & "." & v.Minor.ToString("00") & "." & v.Build.ToString("00"), M(mMain, "gsAppVersion"))
         For Each kv In {"File:2", "Load:3", "Close:4", "Settings:5", "COMPort:6", "Language:7", "Help:8", "Info:9"}
             Assert.Equal(Txt(CInt(kv.Split(":"c)(1))), CType(M(mMain, "Mnu" & kv.Split(":"c)(0) & "ToolStripMenuItem"), ToolStripItem).Text)
@@ -256,7 +257,7 @@ Public Class DIAG4MainTests
                                       s = C(fm, "lblDIAGInfo").Text & "|" & C(fm, "lblCopyright").Text
                                       fm.Close()
                                   End Sub))
-        Assert.Equal(Txt(14) & " DIAG 4.0, " & CStr(M(mMain, "gsAppVersion")) & "|" & mAsm.GetCustomAttribute(Of AssemblyCopyrightAttribute)().Copyright, s)
+        Assert.Equal(Txt(14) & " DIAG 4.0, " & CStr(M(mMain, "gsAppVersion")) & "|" & If(Assembly.GetEntryAssembly(), mAsm).GetCustomAttribute(Of AssemblyCopyrightAttribute)().Copyright, s)
     End Sub
 
     <Fact>
