@@ -296,6 +296,7 @@ Public Class DIAG4MainTests
         Dim t = Tel(1, 59, 1001)
         Show(t, "a.di4")
         Dim sSave = Path.Combine(mDir, "s.di4")
+        MakeDesktopFolder()
         Modal(Sub() Click(Disp("a.di4"), "MnuSaveToolStripMenuItem"),
               New Action(Of Form)(Sub(fm)
                                       AllOf(fm).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = sSave

@@ -190,8 +190,7 @@ Public Class GsOsaTests
 
     <Fact>
     Public Sub Job2_File_Load_Save_Autosave_Close()
-        ' Mono's file dialog opens on the desktop folder and warns when it does not exist
-        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        MakeDesktopFolder()
         ' live telegram: autosaved under save name, serial and date, in the format Load reads back
         Show(Tel(1750, 19, 2), "")
         Dim sAuto = Path.Combine(mDir, "OxySensODP_C2_123456_" & Now.ToString("yyyyMMdd") & ".di4")

@@ -24,4 +24,11 @@ Friend Module TestSupport
         End Using
     End Sub
 
+    ''' <summary>Mono's file dialog opens on its last folder, or on the desktop folder once that is gone,
+    ''' and its Save button refuses a current folder that does not exist with a message box that the
+    ''' tests' answering timers cannot reach while they click: the desktop folder is made first.</summary>
+    Friend Sub MakeDesktopFolder()
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+    End Sub
+
 End Module
