@@ -229,7 +229,9 @@ Public Class clsGraph
                 'Draw the blank part of the graph.
                 Dim GradientRectangleTop As Rectangle = New Rectangle(0, 0, intPictureBoxInnerWidth, intHeightOffset)
                 Dim brushTop As New LinearGradientBrush(GradientRectangleTop, BargraphBackcolorLeft, BargraphBackcolorRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGraph.CreateGraphics.FillRectangle(brushTop, GradientRectangleTop)
+                Using g As Graphics = objGraph.CreateGraphics
+                    g.FillRectangle(brushTop, GradientRectangleTop)
+                End Using
                 brushTop.Dispose()
             End If
 
@@ -237,7 +239,9 @@ Public Class clsGraph
                 'Draw the colorized part of the graph.
                 Dim GradientRectangleBottom As Rectangle = New Rectangle(0, intHeightOffset, intPictureBoxInnerWidth, intPictureBoxInnerHeight)
                 Dim brushBottom As New LinearGradientBrush(GradientRectangleBottom, mBargraphForecolorLeft, BargraphForecolorRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGraph.CreateGraphics.FillRectangle(brushBottom, GradientRectangleBottom)
+                Using g As Graphics = objGraph.CreateGraphics
+                    g.FillRectangle(brushBottom, GradientRectangleBottom)
+                End Using
                 brushBottom.Dispose()
             End If
 
@@ -245,7 +249,9 @@ Public Class clsGraph
                 'Draw the pointer.
                 Dim GradientRectanglePointer As Rectangle = New Rectangle(0, intHeightOffset - 1, intPictureBoxInnerWidth, 3)
                 Dim brushPointer As New LinearGradientBrush(GradientRectanglePointer, BargraphPointerLeft, BargraphPointerRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGraph.CreateGraphics.FillRectangle(brushPointer, GradientRectanglePointer)
+                Using g As Graphics = objGraph.CreateGraphics
+                    g.FillRectangle(brushPointer, GradientRectanglePointer)
+                End Using
                 brushPointer.Dispose()
             End If
         End If
@@ -343,7 +349,9 @@ Public Class clsGraph
                 'Draw the top part of the meter.
                 Dim GradientRectangleTop As Rectangle = New Rectangle(0, 0, intPictureBoxInnerWidth, intHeightGaugeTop)
                 Dim brushTop As New LinearGradientBrush(GradientRectangleTop, GaugeBackcolorLeft, mGaugeBackcolorRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGauge.CreateGraphics.FillRectangle(brushTop, GradientRectangleTop)
+                Using g As Graphics = objGauge.CreateGraphics
+                    g.FillRectangle(brushTop, GradientRectangleTop)
+                End Using
                 brushTop.Dispose()
             End If
 
@@ -351,7 +359,9 @@ Public Class clsGraph
                 'Draw the  bottom part of the meter.
                 Dim GradientRectangleBottom As Rectangle = New Rectangle(0, intHeightGaugeTop + intHeightGaugeCenter, intPictureBoxInnerWidth, intHeightGaugeTop)
                 Dim brushBottom As New LinearGradientBrush(GradientRectangleBottom, GaugeBackcolorLeft, GaugeBackcolorRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGauge.CreateGraphics.FillRectangle(brushBottom, GradientRectangleBottom)
+                Using g As Graphics = objGauge.CreateGraphics
+                    g.FillRectangle(brushBottom, GradientRectangleBottom)
+                End Using
                 brushBottom.Dispose()
             End If
 
@@ -359,7 +369,9 @@ Public Class clsGraph
                 'Draw the colorized part of the graph.
                 Dim GradientRectangleCenter As Rectangle = New Rectangle(0, intHeightGaugeTop, intPictureBoxInnerWidth, intHeightGaugeCenter)
                 Dim brushCenter As New LinearGradientBrush(GradientRectangleCenter, GaugeForecolorLeft, GaugeForecolorRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGauge.CreateGraphics.FillRectangle(brushCenter, GradientRectangleCenter)
+                Using g As Graphics = objGauge.CreateGraphics
+                    g.FillRectangle(brushCenter, GradientRectangleCenter)
+                End Using
                 brushCenter.Dispose()
             End If
 
@@ -367,7 +379,9 @@ Public Class clsGraph
                 'Draw the pointer.
                 Dim GradientRectanglePointer As Rectangle = New Rectangle(0, intHeightOffset - 1, intPictureBoxInnerWidth, 3)
                 Dim brushPointer As New LinearGradientBrush(GradientRectanglePointer, GaugePointerLeft, GaugePointerRight, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
-                objGauge.CreateGraphics.FillRectangle(brushPointer, GradientRectanglePointer)
+                Using g As Graphics = objGauge.CreateGraphics
+                    g.FillRectangle(brushPointer, GradientRectanglePointer)
+                End Using
                 brushPointer.Dispose()
             End If
         End If
