@@ -197,6 +197,9 @@ Public Class TMuSTests
         Assert.Equal(CStr(SER), C("lblSerialDevice").Text)
         Assert.StartsWith("24.1", C("lblPowerSupply").Text)
         Assert.StartsWith("22.5", C("lblTemperature").Text)
+        ' 15 and 16 thousandths share one imperial value: reply 4 still decodes, the chain goes on
+        Dim p4 = Dev(4) : Put(p4, "AdjSensitivity02", CUShort(16)) : Reply(p4)
+        Assert.Equal(5, LastReq()(1))
     End Sub
 
     <Fact>

@@ -678,6 +678,8 @@ Public Class clsTMuSData
             ' Daten speichern
             For iSensitivity = 0 To aAdjSensitivity.Count - 1
                 AdjSensitivitiesSort(iSensitivity) = aAdjSensitivity.Item(iSensitivity)
+            Next iSensitivity
+            For iSensitivity = 0 To aAdjSensitivityImperial.Count - 1
                 SensitivitiesListImperialSort(iSensitivity) = aAdjSensitivityImperial.Item(iSensitivity)
             Next iSensitivity
 
