@@ -370,6 +370,7 @@ Partial Public Class frmGsOsa
             sx = F_CENT
 
         End If
+        frmComment.Dispose()
 
     End Sub
 
