@@ -594,6 +594,7 @@ Partial Public Class frmMain
                 Me.Cursor = Cursors.Default
             End Try
         End If
+        Me.Cursor = Cursors.Default
 
     End Sub
 
