@@ -107,11 +107,15 @@ Public Class frmReport
         ' print run.
         ReDim Me.ma_Tempfiles(0)
 
-        Export(Report)
-        ' PrintPage indexes m_streams by this counter, so it must be back at 0 before every print
-        ' run.
-        m_currentPageIndex = 0
-        Print()
+        Try
+            Export(Report)
+            ' PrintPage indexes m_streams by this counter, so it must be back at 0 before every print
+            ' run.
+            m_currentPageIndex = 0
+            Print()
+        Finally
+            DeleteTemporaries()
+        End Try
     End Sub
 
     Private Sub Export(ByVal report As LocalReport)
@@ -139,11 +143,12 @@ Public Class frmReport
 
     Private Sub PrintPage(ByVal sender As Object, _
       ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
 
-        ' Each page is drawn over the whole physical page, which matches the zero margins given at
-        ' render time.
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+            ' Each page is drawn over the whole physical page, which matches the zero margins given at
+            ' render time.
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
 
         m_currentPageIndex += 1
         ' Printing stops once every rendered page stream has been used.
