@@ -45,10 +45,9 @@ Partial Public Class frmTMuS
         Dim strLine1 As String
         Dim strLine2 As String
 
-        ' There are 151 fixed slots (0 to 150), and unused slots stay Nothing. If the rows go past
-        ' index 150, the assignment throws and the empty Catch below ends the handler without
-        ' showing any report. Long pattern lists raise the row count.
-        Dim strReportBody(0 To 150) As String
+        ' There are 151 base slots (0 to 150) plus one per listed pattern, and unused slots stay
+        ' Nothing. Long pattern lists raise the row count, so the size grows with them.
+        Dim strReportBody(0 To 150 + lstPatternIllusion.Items.Count + lstPatternFire.Items.Count) As String
 
         Dim blnMainboardFault As Boolean
         Dim blnMainboardActually As Boolean
