@@ -81,6 +81,8 @@ Public Class clsCommonRes
             'Do nothing
         End Try
 
+        frm.Dispose()
+
 
         Return (astrText)
 
