@@ -379,6 +379,15 @@ Public Class M01HTPSTests
         Assert.Equal(Color.White, C("lblRelayAlarmMain").BackColor)
         Assert.Equal(Color.White, C("lblRelayFault").BackColor)
         Assert.Equal(Color.White, C("picLEDAlarmLevel").BackColor)
+        ' no alarm threshold and no smoke counts: the alarm LED does not blink
+        mMain.DataIn(Tg(edit:=Sub(a)
+                                  W16(a, P + 8, 0)
+                                  W16(a, P + 10, 0)
+                              End Sub), Prm(), True)
+        For i = 1 To 2
+            Raise(Member(mForm, "tmrBlink"), "OnTick", EventArgs.Empty)
+            Assert.Equal(Color.White, C("picLEDAlarmLevel").BackColor)
+        Next
     End Sub
 
     <Fact>

@@ -325,7 +325,7 @@ Public Class clsM01HTPSData
                 LEDAlarm = 3
             Else
                 ' Note: In some devices relay2alarm is always 0, so the following query for smokelevelcounts line is redundant, but anyway
-                If SmokeLevelCounts >= SmokeLevelAlarmCounts Then
+                If SmokeLevelAlarmCounts <> 0 AndAlso SmokeLevelCounts >= SmokeLevelAlarmCounts Then
                     LEDAlarm = 2
                 Else
                     LEDAlarm = 0
