@@ -258,6 +258,7 @@ Partial Public Class frmM01HTPSDisplay
             Catch ex As Exception
             End Try
         End If
+        objComment.Dispose()
     End Sub
 
     ''' <summary>
