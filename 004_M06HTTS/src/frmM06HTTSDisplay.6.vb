@@ -125,7 +125,10 @@ Partial Public Class frmM06HTTSDisplay
         objCommentDialog.Icon = My.Resources.IconLupe_PA
 
         ' If the comment dialog is cancelled, nothing is built and no event is raised.
-        If objCommentDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If objCommentDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            objCommentDialog.Dispose()
+            Exit Sub
+        End If
 
         Try
 
@@ -533,6 +536,7 @@ Partial Public Class frmM06HTTSDisplay
         Catch ex As Exception
 
         End Try
+        objCommentDialog.Dispose()
 
     End Sub
     ''' <summary>
