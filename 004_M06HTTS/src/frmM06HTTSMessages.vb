@@ -109,11 +109,13 @@ Public Class frmM06HTTSMessages
     Private Sub frmM19HLSMessages_FormClosing(ByVal sender As Object, _
                                               ByVal e As System.Windows.Forms.FormClosingEventArgs) _
                                               Handles Me.FormClosing
-        ' The close is cancelled and the window only hidden, so this one instance and its row
-        ' values live on. Reopening it shows the same rows, and callers can keep filling it while
-        ' it is hidden.
-        Me.Hide()
-        e.Cancel = True
+        ' When the user closes it, the close is cancelled and the window only hidden, so this one
+        ' instance and its row values live on. Reopening it shows the same rows, and callers can
+        ' keep filling it while it is hidden.
+        If e.CloseReason = CloseReason.UserClosing Then
+            Me.Hide()
+            e.Cancel = True
+        End If
     End Sub
 
 #Region "Allgemeine Methoden"
