@@ -375,7 +375,7 @@ Partial Public Class frmM07HTMSDisplay
             lblErrRedundancyFanActive.Text = maText(99)
 
             fraMessagesLegend.Text = maText(29)
-            lblErrActLegend.Text = maText(AUTOSAVEINTERVAL)
+            lblErrActLegend.Text = maText(30)
             lblErrSavLegend.Text = maText(31)
 
             fraSwParaNr.Text = ""
