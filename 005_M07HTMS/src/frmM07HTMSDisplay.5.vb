@@ -265,7 +265,8 @@ Partial Public Class frmM07HTMSDisplay
 
 					Else
 						' An unreadable flow is drawn as a yellow pointer at 0 on every call,
-						' without updating mintAirflowStateOld.
+						' and the stored state is cleared so the next readable flow redraws.
+						mintAirflowStateOld = Integer.MinValue
 						mclsGauge01.GaugePointerLeft = Color.Yellow '   All colors see VBGraphics.Colors.  (Defaults are white against black)
 						mclsGauge01.GaugePointerRight = Color.Gold '   There is no default
 
