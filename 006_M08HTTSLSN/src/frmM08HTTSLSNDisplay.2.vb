@@ -260,7 +260,7 @@ Partial Public Class frmM08HTTSLSNDisplay
                 fraMessagesReset.Text = asFileContent(58)
                 btnMessagesReset.Text = asFileContent(13)
                 fraMessagesLegend.Text = asFileContent(29)
-                lblErrActLegend.Text = asFileContent(AUTOSAVEINTERVAL)
+                lblErrActLegend.Text = asFileContent(30)
                 lblErrSavLegend.Text = asFileContent(31)
 
                 'settings tab
