@@ -700,6 +700,8 @@ Partial Public Class frmM08HTTSLSNDisplay
             End Try
         End If
 
+        objReportComment.Dispose()
+
     End Sub
 
     ''' <summary>
