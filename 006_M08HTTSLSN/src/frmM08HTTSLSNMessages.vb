@@ -64,12 +64,14 @@ Public Class frmM08HTTSLSNMessages
 
     End Sub
     ''' <summary>
-    ''' Every close request is cancelled, whatever its reason, so the instance and its grid contents
+    ''' A close requested by the user is cancelled, so the instance and its grid contents
     ''' survive and the window can be shown again.
     ''' </summary>
     Private Sub frmM08HTTSLSNMessages_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Me.Hide()
-        e.Cancel = True
+        If (e.CloseReason = CloseReason.UserClosing) Then
+            Me.Hide()
+            e.Cancel = True
+        End If
 
     End Sub
     ''' <summary>
