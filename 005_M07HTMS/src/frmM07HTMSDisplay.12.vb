@@ -473,7 +473,10 @@ Partial Public Class frmM07HTMSDisplay
         Dim objComment As New frmReportComment
         objComment.Text = msLang_frmReportCommentHeadline
         objComment.Icon = My.Resources.IconLupe_PA
-        If objComment.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If objComment.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            objComment.Dispose()
+            Exit Sub
+        End If
         Try
             With mclsM07HTMSData
                 If objComment.txtComment1.Text <> "" Then lstTXT.Add(objComment.txtComment1.Text)
@@ -522,6 +525,7 @@ Partial Public Class frmM07HTMSDisplay
             End With
         Catch ex As Exception
         End Try
+        objComment.Dispose()
     End Sub
 
     ''' <summary>

@@ -288,6 +288,7 @@ Partial Public Class frmM11HODADisplay
             Catch ex As Exception
             End Try
         End If
+        objComment.Dispose()
     End Sub
 
     ''' <summary>
