@@ -178,7 +178,7 @@ Partial Public Class frmTMuS
         ' Progress bar for data collection
         With objProgressBarWait
             .Left = fraCustomer.Left + (fraCustomer.Width - .Width) / 2
-            .Top = fraCustomer.Top - STD_FAULT_DELAY_SECONDS + (fraCustomer.Height - .Height) / 2
+            .Top = fraCustomer.Top - 40 + (fraCustomer.Height - .Height) / 2
         End With
 
         With lblProgressBarWait

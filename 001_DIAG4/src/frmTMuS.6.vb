@@ -435,13 +435,13 @@ Partial Public Class frmTMuS
                 'Abstand zwischen zwei Linien
                 x = .Top + .Height - 1
                 'bottom of rectangle
-                For i = 0 To STD_ALARM_DELAY
+                For i = 0 To 10
                     ' Each step is 10 percent. With Top 10 and Height 202 the bottom is 211, so i
                     ' = 5 lands at 211 - 2 * 5 * 10 = 111 and i = 10 at 11. Labels exist only for
                     ' 0 to 10, so any i beyond 10 draws a tick without a label, above the top.
                     memXPosition = CInt(x - (y * i * 100 / 10))
                     'space of levels: 0-100%: 10% 
-                    If i = STD_ALARM_DELAY Then
+                    If i = 10 Then
                         ' The last tick moves one pixel up, from 11 to 10 in the example above.
                         memXPosition = memXPosition - 1
                     End If
@@ -623,10 +623,10 @@ Partial Public Class frmTMuS
                 'Abstand zwischen zwei Linien
                 x = .Top + .Height - 1
                 'bottom of rectangle
-                For i = 0 To STD_ALARM_DELAY
+                For i = 0 To 10
                     memXPosition = CInt(x - (y * i * 100 / 10))
                     'space of levels: 0-100%: 10% 
-                    If i = STD_ALARM_DELAY Then
+                    If i = 10 Then
                         memXPosition = memXPosition - 1
                     End If
 

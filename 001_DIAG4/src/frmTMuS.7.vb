@@ -438,9 +438,7 @@ Partial Public Class frmTMuS
                         Index = Index + 1
                         strReportBody(Index) = strErrorState
                     End If
-                    ' STD_ALARM_DELAY is used as the error code here. Any value outside 0 to 31
-                    ' yields no row.
-                    strErrorState = GetErrorMessage4Report(STD_ALARM_DELAY)
+                    strErrorState = GetErrorMessage4Report(10)
                     If (strErrorState <> "") Then
                         Index = Index + 1
                         strReportBody(Index) = strErrorState
@@ -643,7 +641,7 @@ Partial Public Class frmTMuS
                     Index = Index + 1
 
                     Dim ColumnsWidth() As Integer
-                    ColumnsWidth = New Integer() {20, STD_FAULT_DELAY_SECONDS, 220, 330, 440}
+                    ColumnsWidth = New Integer() {20, 40, 220, 330, 440}
 
                     ' The body array is passed whole, including the Nothing slots after the last
                     ' row.

@@ -2596,10 +2596,10 @@ Partial Class frmTMuS
         '
         resources.ApplyResources(Me.numAirflowThresholdUser, "numAirflowThresholdUser")
         Me.numAirflowThresholdUser.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.numAirflowThresholdUser.Minimum = New Decimal(New Integer() {STD_ALARM_DELAY, 0, 0, 0})
+        Me.numAirflowThresholdUser.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.numAirflowThresholdUser.Name = "numAirflowThresholdUser"
         Me.HelpProvider1.SetShowHelp(Me.numAirflowThresholdUser, CBool(resources.GetObject("numAirflowThresholdUser.ShowHelp")))
-        Me.numAirflowThresholdUser.Value = New Decimal(New Integer() {STD_ALARM_DELAY, 0, 0, 0})
+        Me.numAirflowThresholdUser.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'lblAirflowThresholdD
         '
@@ -2664,10 +2664,10 @@ Partial Class frmTMuS
         '
         resources.ApplyResources(Me.numAnalysisLevelUser, "numAnalysisLevelUser")
         Me.numAnalysisLevelUser.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.numAnalysisLevelUser.Minimum = New Decimal(New Integer() {STD_ALARM_DELAY, 0, 0, 0})
+        Me.numAnalysisLevelUser.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.numAnalysisLevelUser.Name = "numAnalysisLevelUser"
         Me.HelpProvider1.SetShowHelp(Me.numAnalysisLevelUser, CBool(resources.GetObject("numAnalysisLevelUser.ShowHelp")))
-        Me.numAnalysisLevelUser.Value = New Decimal(New Integer() {STD_ALARM_DELAY, 0, 0, 0})
+        Me.numAnalysisLevelUser.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'lblAnalysisLevelD
         '

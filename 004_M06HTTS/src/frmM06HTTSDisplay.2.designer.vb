@@ -709,7 +709,7 @@ Partial Class frmM06HTTSDisplay
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Controls.Add(Me.TabPage4)
         Me.TabControl1.Controls.Add(Me.TabPage5)
-        Me.TabControl1.Location = New System.Drawing.Point(8, AUTOSAVEINTERVAL)
+        Me.TabControl1.Location = New System.Drawing.Point(8, 30)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(694, 405)
@@ -896,7 +896,7 @@ Partial Class frmM06HTTSDisplay
         '
         Me.lblAlarmInfoLevel01.AutoSize = True
         Me.lblAlarmInfoLevel01.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmInfoLevel01.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmInfoLevel01.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmInfoLevel01.Name = "lblAlarmInfoLevel01"
         Me.lblAlarmInfoLevel01.Size = New System.Drawing.Size(50, 13)
         Me.lblAlarmInfoLevel01.TabIndex = 24
@@ -951,7 +951,7 @@ Partial Class frmM06HTTSDisplay
         '
         Me.lblAlarmPreLevel01.AutoSize = True
         Me.lblAlarmPreLevel01.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmPreLevel01.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmPreLevel01.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmPreLevel01.Name = "lblAlarmPreLevel01"
         Me.lblAlarmPreLevel01.Size = New System.Drawing.Size(48, 13)
         Me.lblAlarmPreLevel01.TabIndex = 24
@@ -1006,7 +1006,7 @@ Partial Class frmM06HTTSDisplay
         '
         Me.lblAlarmLevel01.AutoSize = True
         Me.lblAlarmLevel01.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmLevel01.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmLevel01.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmLevel01.Name = "lblAlarmLevel01"
         Me.lblAlarmLevel01.Size = New System.Drawing.Size(61, 13)
         Me.lblAlarmLevel01.TabIndex = 24

@@ -21,7 +21,7 @@ Partial Public Class frmM06HTTSDisplay
         Me.lblGauge02_2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblGauge02_2.Location = New System.Drawing.Point(45, 64)
         Me.lblGauge02_2.Name = "lblGauge02_2"
-        Me.lblGauge02_2.Size = New System.Drawing.Size(AUTOSAVEINTERVAL, 13)
+        Me.lblGauge02_2.Size = New System.Drawing.Size(30, 13)
         Me.lblGauge02_2.TabIndex = 9
         Me.lblGauge02_2.Text = "Max."
         '
@@ -116,7 +116,7 @@ Partial Public Class frmM06HTTSDisplay
         '
         Me.lblAlarmInfoLevel02.AutoSize = True
         Me.lblAlarmInfoLevel02.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmInfoLevel02.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmInfoLevel02.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmInfoLevel02.Name = "lblAlarmInfoLevel02"
         Me.lblAlarmInfoLevel02.Size = New System.Drawing.Size(50, 13)
         Me.lblAlarmInfoLevel02.TabIndex = 24
@@ -171,7 +171,7 @@ Partial Public Class frmM06HTTSDisplay
         '
         Me.lblAlarmPreLevel02.AutoSize = True
         Me.lblAlarmPreLevel02.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmPreLevel02.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmPreLevel02.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmPreLevel02.Name = "lblAlarmPreLevel02"
         Me.lblAlarmPreLevel02.Size = New System.Drawing.Size(48, 13)
         Me.lblAlarmPreLevel02.TabIndex = 24
@@ -226,7 +226,7 @@ Partial Public Class frmM06HTTSDisplay
         '
         Me.lblAlarmLevel02.AutoSize = True
         Me.lblAlarmLevel02.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblAlarmLevel02.Location = New System.Drawing.Point(5, AUTOSAVEINTERVAL)
+        Me.lblAlarmLevel02.Location = New System.Drawing.Point(5, 30)
         Me.lblAlarmLevel02.Name = "lblAlarmLevel02"
         Me.lblAlarmLevel02.Size = New System.Drawing.Size(61, 13)
         Me.lblAlarmLevel02.TabIndex = 24
@@ -992,7 +992,7 @@ Partial Public Class frmM06HTTSDisplay
         Me.lblLogicSensD02.Location = New System.Drawing.Point(388, 217)
         Me.lblLogicSensD02.Name = "lblLogicSensD02"
         Me.lblLogicSensD02.Size = New System.Drawing.Size(151, 13)
-        Me.lblLogicSensD02.TabIndex = AUTOSAVEINTERVAL
+        Me.lblLogicSensD02.TabIndex = 30
         Me.lblLogicSensD02.Text = "LOGIC·SENS"
         Me.lblLogicSensD02.TextAlign = System.Drawing.ContentAlignment.TopRight
         '

@@ -200,13 +200,13 @@ Partial Class frmM06HTTSDisplay
         Me.lblGauge01_2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblGauge01_2.Location = New System.Drawing.Point(45, 64)
         Me.lblGauge01_2.Name = "lblGauge01_2"
-        Me.lblGauge01_2.Size = New System.Drawing.Size(AUTOSAVEINTERVAL, 13)
+        Me.lblGauge01_2.Size = New System.Drawing.Size(30, 13)
         Me.lblGauge01_2.TabIndex = 9
         Me.lblGauge01_2.Text = "Max."
         Me.lblGauge01_1.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblGauge01_1.Location = New System.Drawing.Point(45, 147)
         Me.lblGauge01_1.Name = "lblGauge01_1"
-        Me.lblGauge01_1.Size = New System.Drawing.Size(51, AUTOSAVEINTERVAL)
+        Me.lblGauge01_1.Size = New System.Drawing.Size(51, 30)
         Me.lblGauge01_1.TabIndex = 8
         Me.lblGauge01_1.Text = "Soll"
         Me.lblGauge01_0.AutoSize = True
@@ -668,7 +668,7 @@ Partial Class frmM06HTTSDisplay
         Me.lblLogicSensD01.Location = New System.Drawing.Point(388, 217)
         Me.lblLogicSensD01.Name = "lblLogicSensD01"
         Me.lblLogicSensD01.Size = New System.Drawing.Size(151, 13)
-        Me.lblLogicSensD01.TabIndex = AUTOSAVEINTERVAL
+        Me.lblLogicSensD01.TabIndex = 30
         Me.lblLogicSensD01.Text = "LOGIC·SENS"
         Me.lblLogicSensD01.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.picDIL_4_01.Location = New System.Drawing.Point(336, 117)

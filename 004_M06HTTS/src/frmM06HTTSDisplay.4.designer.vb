@@ -170,7 +170,7 @@ Partial Class frmM06HTTSDisplay
         Me.btnMessagesReset.Location = New System.Drawing.Point(35, 22)
         Me.btnMessagesReset.Name = "btnMessagesReset"
         Me.btnMessagesReset.Size = New System.Drawing.Size(100, 25)
-        Me.btnMessagesReset.TabIndex = AUTOSAVEINTERVAL
+        Me.btnMessagesReset.TabIndex = 30
         Me.btnMessagesReset.Text = "Rückstellen"
         Me.btnMessagesReset.UseVisualStyleBackColor = True
         '
@@ -435,7 +435,7 @@ Partial Class frmM06HTTSDisplay
         'TabControl2
         '
         Me.TabControl2.Controls.Add(Me.TabPage6)
-        Me.TabControl2.Location = New System.Drawing.Point(1050, AUTOSAVEINTERVAL)
+        Me.TabControl2.Location = New System.Drawing.Point(1050, 30)
         Me.TabControl2.Name = "TabControl2"
         Me.TabControl2.SelectedIndex = 0
         Me.TabControl2.Size = New System.Drawing.Size(435, 405)
@@ -603,7 +603,7 @@ Partial Class frmM06HTTSDisplay
         '
         'picHelpMnu
         '
-        Me.picHelpMnu.Location = New System.Drawing.Point(1007, AUTOSAVEINTERVAL)
+        Me.picHelpMnu.Location = New System.Drawing.Point(1007, 30)
         Me.picHelpMnu.Name = "picHelpMnu"
         Me.picHelpMnu.Size = New System.Drawing.Size(37, 28)
         Me.picHelpMnu.TabIndex = 88

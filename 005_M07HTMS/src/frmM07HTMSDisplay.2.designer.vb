@@ -180,7 +180,7 @@ Partial Public Class frmM07HTMSDisplay
         Me.fraAlarmPreLevel01.Location = New System.Drawing.Point(95, 102)
         Me.fraAlarmPreLevel01.Name = "fraAlarmPreLevel01"
         Me.fraAlarmPreLevel01.Size = New System.Drawing.Size(82, 47)
-        Me.fraAlarmPreLevel01.TabIndex = STD_AIRFLOW_THRESHOLD
+        Me.fraAlarmPreLevel01.TabIndex = 17
         'picLEDAlarmPreLevel01
         Me.picLEDAlarmPreLevel01.BackColor = System.Drawing.Color.White
         Me.picLEDAlarmPreLevel01.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -851,7 +851,7 @@ Partial Public Class frmM07HTMSDisplay
         Me.lblAirflowInitActive.Location = New System.Drawing.Point(425, 31)
         Me.lblAirflowInitActive.Name = "lblAirflowInitActive"
         Me.lblAirflowInitActive.Size = New System.Drawing.Size(188, 13)
-        Me.lblAirflowInitActive.TabIndex = STD_FAULT_DELAY_SECONDS
+        Me.lblAirflowInitActive.TabIndex = 40
         Me.lblAirflowInitActive.Text = "Luftstrominitialisierung aktiv"
         Me.lblAirflowInitActive.TextAlign = System.Drawing.ContentAlignment.TopRight
         'btnSettingsAirflowStandard
@@ -1006,7 +1006,7 @@ Partial Public Class frmM07HTMSDisplay
         Me.fraRoomIdent.Location = New System.Drawing.Point(380, 85)
         Me.fraRoomIdent.Name = "fraRoomIdent"
         Me.fraRoomIdent.Size = New System.Drawing.Size(287, 28)
-        Me.fraRoomIdent.TabIndex = STD_FAULT_DELAY_SECONDS
+        Me.fraRoomIdent.TabIndex = 40
         'lblRoomIdentD
         Me.lblRoomIdentD.AutoSize = True
         Me.lblRoomIdentD.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)

@@ -245,7 +245,7 @@ Partial Public Class frmM07HTMSDisplay
             ' Centres the bar over fraCustomer; with Left 100, Width 400 and a bar Width 200, the
             ' bar's Left is 100 + (400 - 200) / 2 = 200. CInt rounds halves to even.
             .Left = CInt(fraCustomer.Left + (fraCustomer.Width - .Width) / 2)
-            .Top = CInt(fraCustomer.Top - STD_FAULT_DELAY_SECONDS + (fraCustomer.Height - .Height) / 2)
+            .Top = CInt(fraCustomer.Top - 40 + (fraCustomer.Height - .Height) / 2)
         End With
 
         With lblProgressBarWait

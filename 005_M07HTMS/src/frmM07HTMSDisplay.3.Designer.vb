@@ -117,7 +117,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblFaultDelayMinutes.Location = New System.Drawing.Point(160, 4)
         Me.lblFaultDelayMinutes.Name = "lblFaultDelayMinutes"
         Me.lblFaultDelayMinutes.Size = New System.Drawing.Size(75, 18)
-        Me.lblFaultDelayMinutes.TabIndex = STD_AIRFLOW_THRESHOLD
+        Me.lblFaultDelayMinutes.TabIndex = 17
         Me.lblFaultDelayMinutes.Text = "0"
         Me.lblFaultDelayMinutes.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -218,7 +218,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblDynamicAirflowD.Location = New System.Drawing.Point(45, 8)
         Me.lblDynamicAirflowD.Name = "lblDynamicAirflowD"
         Me.lblDynamicAirflowD.Size = New System.Drawing.Size(114, 13)
-        Me.lblDynamicAirflowD.TabIndex = AUTOSAVEINTERVAL
+        Me.lblDynamicAirflowD.TabIndex = 30
         Me.lblDynamicAirflowD.Text = "Dynamischer Luftstrom"
         '
         'chkDynamicAirflow
@@ -325,7 +325,7 @@ Partial Class frmM07HTMSDisplay
         'lblSensitivityU
         '
         Me.lblSensitivityU.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblSensitivityU.Location = New System.Drawing.Point(246, AUTOSAVEINTERVAL)
+        Me.lblSensitivityU.Location = New System.Drawing.Point(246, 30)
         Me.lblSensitivityU.Name = "lblSensitivityU"
         Me.lblSensitivityU.Size = New System.Drawing.Size(28, 13)
         Me.lblSensitivityU.TabIndex = 2
@@ -346,7 +346,7 @@ Partial Class frmM07HTMSDisplay
         'lblSensitivityD
         '
         Me.lblSensitivityD.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblSensitivityD.Location = New System.Drawing.Point(13, AUTOSAVEINTERVAL)
+        Me.lblSensitivityD.Location = New System.Drawing.Point(13, 30)
         Me.lblSensitivityD.Name = "lblSensitivityD"
         Me.lblSensitivityD.Size = New System.Drawing.Size(146, 13)
         Me.lblSensitivityD.TabIndex = 0
@@ -486,7 +486,7 @@ Partial Class frmM07HTMSDisplay
         Me.fraMessagesLegendRoomIdent04.Location = New System.Drawing.Point(6, 371)
         Me.fraMessagesLegendRoomIdent04.Name = "fraMessagesLegendRoomIdent04"
         Me.fraMessagesLegendRoomIdent04.Size = New System.Drawing.Size(673, 59)
-        Me.fraMessagesLegendRoomIdent04.TabIndex = STD_FAULT_DELAY_SECONDS
+        Me.fraMessagesLegendRoomIdent04.TabIndex = 40
         Me.fraMessagesLegendRoomIdent04.TabStop = False
         Me.fraMessagesLegendRoomIdent04.Text = "Legende"
         '
@@ -530,7 +530,7 @@ Partial Class frmM07HTMSDisplay
         Me.picLegEstablishedTransportInvalid.Location = New System.Drawing.Point(467, 29)
         Me.picLegEstablishedTransportInvalid.Name = "picLegEstablishedTransportInvalid"
         Me.picLegEstablishedTransportInvalid.Size = New System.Drawing.Size(26, 10)
-        Me.picLegEstablishedTransportInvalid.TabIndex = AUTOSAVEINTERVAL
+        Me.picLegEstablishedTransportInvalid.TabIndex = 30
         Me.picLegEstablishedTransportInvalid.TabStop = False
         '
         'lblLegFireAreaNotDetected
@@ -913,7 +913,7 @@ Partial Class frmM07HTMSDisplay
         Me.picFireAreaE.BackColor = System.Drawing.Color.White
         Me.picFireAreaE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.picFireAreaE.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.picFireAreaE.Location = New System.Drawing.Point(152, STD_AIRFLOW_THRESHOLD)
+        Me.picFireAreaE.Location = New System.Drawing.Point(152, 17)
         Me.picFireAreaE.Name = "picFireAreaE"
         Me.picFireAreaE.Size = New System.Drawing.Size(26, 10)
         Me.picFireAreaE.TabIndex = 118

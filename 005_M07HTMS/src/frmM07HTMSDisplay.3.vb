@@ -48,9 +48,7 @@ Partial Public Class frmM07HTMSDisplay
             MnuLanguageToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & 7)
 
             MnuTemperatureToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & 16)
-            ' The Celsius text key is built from STD_AIRFLOW_THRESHOLD. Changing that constant
-            ' also changes which label this menu item reads.
-            MnuCelsiusToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & STD_AIRFLOW_THRESHOLD)
+            MnuCelsiusToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & 17)
             MnuFahrenheitToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & 18)
 
             MnuMetricToolStripMenuItem.Text = GetLanguageTableLabelText(LABELPREFIX & 49)

@@ -59,7 +59,7 @@ Partial Class frmM07HTMSDisplay
         Me.numPreSelectionTimeMin.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
         Me.numPreSelectionTimeMin.Name = "numPreSelectionTimeMin"
         Me.numPreSelectionTimeMin.Size = New System.Drawing.Size(52, 20)
-        Me.numPreSelectionTimeMin.TabIndex = STD_AIRFLOW_THRESHOLD
+        Me.numPreSelectionTimeMin.TabIndex = 17
         Me.numPreSelectionTimeMin.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'lblPreSelectionTime
@@ -67,7 +67,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblPreSelectionTime.Location = New System.Drawing.Point(190, 177)
         Me.lblPreSelectionTime.Name = "lblPreSelectionTime"
         Me.lblPreSelectionTime.Size = New System.Drawing.Size(143, 31)
-        Me.lblPreSelectionTime.TabIndex = AUTOSAVEINTERVAL
+        Me.lblPreSelectionTime.TabIndex = 30
         Me.lblPreSelectionTime.Text = "Vorwahlzeit"
         Me.lblPreSelectionTime.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -100,7 +100,7 @@ Partial Class frmM07HTMSDisplay
         Me.picMeasuringActive.Location = New System.Drawing.Point(339, 263)
         Me.picMeasuringActive.Name = "picMeasuringActive"
         Me.picMeasuringActive.Size = New System.Drawing.Size(26, 10)
-        Me.picMeasuringActive.TabIndex = STD_FAULT_DELAY_SECONDS
+        Me.picMeasuringActive.TabIndex = 40
         Me.picMeasuringActive.TabStop = False
         '
         'lblPreSelectionTimeMin
@@ -902,7 +902,7 @@ Partial Class frmM07HTMSDisplay
         '
         Me.Label3.AutoSize = True
         Me.Label3.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.Label3.Location = New System.Drawing.Point(832, AUTOSAVEINTERVAL)
+        Me.Label3.Location = New System.Drawing.Point(832, 30)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(150, 13)
         Me.Label3.TabIndex = 85

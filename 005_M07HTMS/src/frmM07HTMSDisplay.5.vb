@@ -201,7 +201,7 @@ Partial Public Class frmM07HTMSDisplay
 				If MnuFahrenheitToolStripMenuItem.Checked = True Then
 					lblTemperature01.Text = mclsCR.Celsius2Fahrenheit(.TEM_GetTemperature, 1) & " " & GetLanguageTableLabelText(LABELPREFIX & 18)
 				Else
-					lblTemperature01.Text = Format(.TEM_GetTemperature, "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & STD_AIRFLOW_THRESHOLD)
+					lblTemperature01.Text = Format(.TEM_GetTemperature, "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & 17)
 				End If
 
 				'Main board airflow/airspeed

@@ -610,7 +610,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblLSN_LEDPower01.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblLSN_LEDPower01.Location = New System.Drawing.Point(107, 33)
         Me.lblLSN_LEDPower01.Name = "lblLSN_LEDPower01"
-        Me.lblLSN_LEDPower01.Size = New System.Drawing.Size(STD_FAULT_DELAY_SECONDS, 13)
+        Me.lblLSN_LEDPower01.Size = New System.Drawing.Size(40, 13)
         Me.lblLSN_LEDPower01.TabIndex = 22
         Me.lblLSN_LEDPower01.Text = "Betrieb"
         '
@@ -666,7 +666,7 @@ Partial Class frmM07HTMSDisplay
         Me.picLSN_LEDFault01.Location = New System.Drawing.Point(75, 81)
         Me.picLSN_LEDFault01.Name = "picLSN_LEDFault01"
         Me.picLSN_LEDFault01.Size = New System.Drawing.Size(26, 10)
-        Me.picLSN_LEDFault01.TabIndex = STD_AIRFLOW_THRESHOLD
+        Me.picLSN_LEDFault01.TabIndex = 17
         Me.picLSN_LEDFault01.TabStop = False
         '
         'fraStatus01
@@ -700,7 +700,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblLEDPower01.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblLEDPower01.Location = New System.Drawing.Point(107, 27)
         Me.lblLEDPower01.Name = "lblLEDPower01"
-        Me.lblLEDPower01.Size = New System.Drawing.Size(STD_FAULT_DELAY_SECONDS, 13)
+        Me.lblLEDPower01.Size = New System.Drawing.Size(40, 13)
         Me.lblLEDPower01.TabIndex = 22
         Me.lblLEDPower01.Text = "Betrieb"
         '
@@ -745,7 +745,7 @@ Partial Class frmM07HTMSDisplay
         Me.picLEDFault01.Location = New System.Drawing.Point(75, 63)
         Me.picLEDFault01.Name = "picLEDFault01"
         Me.picLEDFault01.Size = New System.Drawing.Size(26, 10)
-        Me.picLEDFault01.TabIndex = STD_AIRFLOW_THRESHOLD
+        Me.picLEDFault01.TabIndex = 17
         Me.picLEDFault01.TabStop = False
         '
         'fraRoomIdent01

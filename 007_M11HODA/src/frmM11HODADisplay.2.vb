@@ -188,7 +188,7 @@ Partial Public Class frmM11HODADisplay
             fraMessagesReset.Text = aCR(CommonRes.STRINGS.eLang_Messages_CLEAR_QUESTION)
             btnMessagesReset.Text = aCR(CommonRes.STRINGS.eLang_Yes)
             fraMessagesLegend.Text = aCR(CommonRes.STRINGS.eLang_Legend)
-            lblErrActLegend.Text = aCR(AUTOSAVEINTERVAL)
+            lblErrActLegend.Text = aCR(30)
             lblErrSavLegend.Text = aCR(CommonRes.STRINGS.eLang_Saved)
             lblAirflowThresholdD.Text = aCR(35)
             lblFaultDelayD.Text = aCR(CommonRes.STRINGS.eLang_Err_CirquitCheckRestart)

@@ -608,7 +608,7 @@ Partial Class frmM11HODADisplay
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
         Me.TabControl1.Controls.Add(Me.TabPage3)
-        Me.TabControl1.Location = New System.Drawing.Point(8, AUTOSAVEINTERVAL)
+        Me.TabControl1.Location = New System.Drawing.Point(8, 30)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(547, 405)
@@ -670,7 +670,7 @@ Partial Class frmM11HODADisplay
         Me.lblGauge01_2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblGauge01_2.Location = New System.Drawing.Point(45, 64)
         Me.lblGauge01_2.Name = "lblGauge01_2"
-        Me.lblGauge01_2.Size = New System.Drawing.Size(AUTOSAVEINTERVAL, 13)
+        Me.lblGauge01_2.Size = New System.Drawing.Size(30, 13)
         Me.lblGauge01_2.TabIndex = 9
         Me.lblGauge01_2.Text = "Max."
         '
@@ -679,7 +679,7 @@ Partial Class frmM11HODADisplay
         Me.lblGauge01_1.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.lblGauge01_1.Location = New System.Drawing.Point(45, 147)
         Me.lblGauge01_1.Name = "lblGauge01_1"
-        Me.lblGauge01_1.Size = New System.Drawing.Size(51, AUTOSAVEINTERVAL)
+        Me.lblGauge01_1.Size = New System.Drawing.Size(51, 30)
         Me.lblGauge01_1.TabIndex = 8
         Me.lblGauge01_1.Text = "Soll"
         '
@@ -886,7 +886,7 @@ Partial Class frmM11HODADisplay
         '
         Me.lblLEDPower.AutoSize = True
         Me.lblLEDPower.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblLEDPower.Location = New System.Drawing.Point(89, AUTOSAVEINTERVAL)
+        Me.lblLEDPower.Location = New System.Drawing.Point(89, 30)
         Me.lblLEDPower.Name = "lblLEDPower"
         Me.lblLEDPower.Size = New System.Drawing.Size(40, 13)
         Me.lblLEDPower.TabIndex = 22
@@ -1198,7 +1198,7 @@ Partial Class frmM11HODADisplay
         Me.btnMessagesReset.Location = New System.Drawing.Point(35, 22)
         Me.btnMessagesReset.Name = "btnMessagesReset"
         Me.btnMessagesReset.Size = New System.Drawing.Size(100, 25)
-        Me.btnMessagesReset.TabIndex = AUTOSAVEINTERVAL
+        Me.btnMessagesReset.TabIndex = 30
         Me.btnMessagesReset.Text = "Rückstellen"
         Me.btnMessagesReset.UseVisualStyleBackColor = True
         '
