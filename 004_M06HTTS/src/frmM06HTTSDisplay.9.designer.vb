@@ -1,4 +1,0 @@
-Partial Class frmM06HTTSDisplay
-    Inherits System.Windows.Forms.Form
-
-End Class
