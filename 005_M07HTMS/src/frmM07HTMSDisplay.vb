@@ -150,7 +150,7 @@ Partial Public Class frmM07HTMSDisplay
     ''' </summary>
     Friend gsDiag4UserDirAutoSave As String
 
-    'Variablen für die Übersetzungstexte, welche aus dem Langue-File geholt werden: frmM07HTMSDisplay.2.vb
+    'Variablen für die Übersetzungstexte, welche aus dem Langue-File geholt werden: frmM07HTMSDisplay.Startup.vb
     Private mbytCmdReceived As Byte
     Private mbytCmdNext As Byte
     Private mbytCmdUser As Byte
