@@ -3,8 +3,8 @@ Module modGlobal
     ' **************************************************
     ' * Proton Smart Logger utility functions
     ' * Asume la estructura del archivo
-    ' * aYear Mod 100
     ' * Prefijo de Año 
+    ' * aYear Mod 100
     ' * Mes 
     ' * Dia
     ' * Hora
@@ -14,8 +14,8 @@ Module modGlobal
 
     Friend Function GetArrayTimeStamp(ByVal aData() As Byte) As DateTime
 
-        Dim iYear As Integer
-        Dim iYearPrefix As Integer
+        Dim iCentury As Integer
+        Dim iYearOfCentury As Integer
         Dim iMonth As Integer
         Dim iDay As Integer
         Dim iHour As Integer
@@ -28,8 +28,8 @@ Module modGlobal
 
             ' The record needs at least nine bytes, and the last two are never read. A shorter
             ' array throws and returns 0001-01-01.
-            iYear = aData(aData.GetUpperBound(0) - 8)
-            iYearPrefix = aData(aData.GetUpperBound(0) - 7)
+            iCentury = aData(aData.GetUpperBound(0) - 8)
+            iYearOfCentury = aData(aData.GetUpperBound(0) - 7)
             iMonth = aData(aData.GetUpperBound(0) - 6)
 
             iDay = aData(aData.GetUpperBound(0) - 5)
@@ -40,7 +40,7 @@ Module modGlobal
 
             ' The start is 0001-01-01, so each date part adds its value minus one. Bytes 20 and 24
             ' give AddYears(2023), year 2024.
-            dDate = dDate.AddYears(iYear * 100 + iYearPrefix - 1)
+            dDate = dDate.AddYears(iCentury * 100 + iYearOfCentury - 1)
             ' Months come before days so AddMonths cannot clamp a late day. Out-of-range values
             ' roll into the next unit.
             dDate = dDate.AddMonths(iMonth - 1)
