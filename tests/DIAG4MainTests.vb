@@ -187,7 +187,7 @@ Public Class DIAG4MainTests
 #End Region
 
     <Fact>
-    Public Sub Job1_Start_NameDescriptionVersion_MenusLeds_Settings()
+    Public Sub Start_NameDescriptionVersion_MenusLeds_Settings()
         Assert.Equal("DIAG 4.0", C(mMain, "lblStartScreenPrgName").Text)
         Dim d = C(mMain, "lblStartScreenPrgDescription")
         Assert.Equal(Txt(14), d.Text)
@@ -206,7 +206,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Load_TextOneAndSeveral_Xml_MalformedXmlOnce()
+    Public Sub Load_TextOneAndSeveral_Xml_MalformedXmlOnce()
         Dim t1 = Tel(1, 59, 1001), t17 = Tel(17, 90)
         Load("one.di4", Log(t1))
         Assert.Contains("1001", Disp("one.di4").Text)
@@ -221,7 +221,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Interface_Language_Stored()
+    Public Sub Interface_Language_Stored()
         Dim st = Settings(), iPort = M(st, "COMPort"), iLang = M(st, "CultureNumber")
         Try
             Modal(Sub() Click(mMain, "MnuCOMPortToolStripMenuItem"), "Cancel")
@@ -250,7 +250,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Info()
+    Public Sub Info()
         Dim s = ""
         Modal(Sub() Click(mMain, "MnuInfoToolStripMenuItem"),
               New Action(Of Form)(Sub(fm)
@@ -261,7 +261,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job5_UnsupportedDevice_ToldOnce()
+    Public Sub UnsupportedDevice_ToldOnce()
         Show(Tel(40, 17), "")
         Dim fm = F("frmDialogMessage")
         Assert.True(fm.Visible)
@@ -276,7 +276,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job6_OtherLayout_SwitchesDisplay_CloseEndsProgram()
+    Public Sub OtherLayout_SwitchesDisplay_CloseEndsProgram()
         Show(Tel(1, 59, 1001), "a.di4")
         Dim f1 = Disp("a.di4")
         Assert.False(mMain.Visible)
@@ -292,7 +292,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Save_Autosave_Framing()
+    Public Sub Save_Autosave_Framing()
         Dim t = Tel(1, 59, 1001)
         Show(t, "a.di4")
         Dim sSave = Path.Combine(mDir, "s.di4")
@@ -319,7 +319,7 @@ Public Class DIAG4MainTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Temperature_Units_Help_Report_Logger()
+    Public Sub Temperature_Units_Help_Report_Logger()
         Show(Tel(1, 59, 1001), "a.di4")
         Dim fd = Disp("a.di4"), st = Settings(), iTemp = M(st, "Temperature"), iUnits = M(st, "Units")
         Click(fd, "MnuFahrenheitToolStripMenuItem") : Click(fd, "MnuImperialToolStripMenuItem")

@@ -138,7 +138,7 @@ Public Class GsOsaTests
 #End Region
 
     <Fact>
-    Public Sub Job1_Decode_ShowsEveryField_RejectedKeepsValuesResetsTitle()
+    Public Sub Decode_ShowsEveryField_RejectedKeepsValuesResetsTitle()
         Show(Tel(4, 56, 1, 2, 58, 1))
         Assert.True(mG.Visible)
         Assert.StartsWith("OXY·SENS ODP-C2-4   [", mG.Text)
@@ -189,7 +189,7 @@ Public Class GsOsaTests
     End Sub
 
     <Fact>
-    Public Sub Job2_File_Load_Save_Autosave_Close()
+    Public Sub File_Load_Save_Autosave_Close()
         MakeDesktopFolder()
         ' live telegram: autosaved under save name, serial and date, in the format Load reads back
         Show(Tel(1750, 19, 2), "")
@@ -223,7 +223,7 @@ Public Class GsOsaTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Report_CommentThenRtx()
+    Public Sub Report_CommentThenRtx()
         Show(Tel())
         Dim asLines() As String = Nothing
         Modal(Sub() Click(mG, "MnuCreateToolStripMenuItem"),
@@ -241,7 +241,7 @@ Public Class GsOsaTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Settings_Port_Language_Temperature()
+    Public Sub Settings_Port_Language_Temperature()
         Show(Tel())
         Modal(Sub() Click(mG, "MnuCOMPortToolStripMenuItem"), "Cancel")
         Assert.Equal("frmDialogPorts", mSeen.Last().Split("|"c)(1))
@@ -263,7 +263,7 @@ Public Class GsOsaTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Help_Info_HelpMenu_ClickForHelp()
+    Public Sub Help_Info_HelpMenu_ClickForHelp()
         Show(Tel())
         Modal(Sub() Click(mG, "MnuInfoToolStripMenuItem"))
         Assert.Equal("frmDialogInfo", mSeen.Last().Split("|"c)(1))
@@ -276,7 +276,7 @@ Public Class GsOsaTests
     End Sub
 
     <Fact>
-    Public Sub Job6_ResetMessages_SendsCommand()
+    Public Sub ResetMessages_SendsCommand()
         Show(Tel())
         Dim sPort = Port()
         Click(mG, "btnMessagesReset")
@@ -314,7 +314,7 @@ Public Class GsOsaTests
     End Function
 
     <Fact>
-    Public Sub Job7_ProofTest_Passes_Protocol_Restart_Close()
+    Public Sub ProofTest_Passes_Protocol_Restart_Close()
         RunTest(1010, &H61)
         Assert.True(Passed())
         Assert.True(mSeen.Last().StartsWith("Proof test completed|"))

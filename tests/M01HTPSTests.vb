@@ -119,7 +119,7 @@ Public Class M01HTPSTests
 #Region "Jobs"
 
     <Fact>
-    Public Sub Job1_DataInDecodesAndShowsTheTelegram()
+    Public Sub DataInDecodesAndShowsTheTelegram()
         mMain.DataIn(Tg(), Prm(), True)
         Assert.StartsWith("TITANUS PRO·SENS", mForm.Text)
         Assert.Contains(New Date(2024, 5, 17, 10, 30, 15).ToString(), mForm.Text)
@@ -146,7 +146,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job2_CaptionsFromParamInAndLoad()
+    Public Sub CaptionsFromParamInAndLoad()
         Assert.Equal("Datei", CType(Member(mForm, "MnuFileToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal("n.a.", CType(Member(mForm, "MnuLoadToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal(mRes(1), T("TabPage1"))
@@ -154,7 +154,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job3_FileMenusAndAutosaveOfLiveTelegrams()
+    Public Sub FileMenusAndAutosaveOfLiveTelegrams()
         Dim tg1 = Tg()
         mMain.DataIn(tg1, Prm(), True)
         Dim e = Last("Save")
@@ -182,7 +182,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReplayedFileIsNotAutosaved()
+    Public Sub ReplayedFileIsNotAutosaved()
         mMain.DataIn(Tg(26), Prm("C:\data\x.di3"), True)
         Assert.StartsWith("TITANUS FUSION", mForm.Text)
         Assert.EndsWith("[C:\data\x.di3]", mForm.Text)
@@ -190,7 +190,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReportAfterCommentDialog()
+    Public Sub ReportAfterCommentDialog()
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "frmReportComment")
@@ -211,7 +211,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SettingsRaiseEventsAndRelabel()
+    Public Sub SettingsRaiseEventsAndRelabel()
         mMain.DataIn(Tg(), Prm(), True)
         Click("MnuCOMPortToolStripMenuItem")
         Assert.NotNull(Last("COM"))
@@ -236,7 +236,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job6_InfoAndHelp()
+    Public Sub InfoAndHelp()
         mMain.DataIn(Tg(), Prm(), True)
         Click("MnuInfoToolStripMenuItem")
         Assert.Equal("TITANUS PRO·SENS", Last("Info").StringValue)
@@ -258,7 +258,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job7_ResetCommandsWithoutCrc()
+    Public Sub ResetCommandsWithoutCrc()
         mMain.DataIn(Tg(26), Prm(), True)
         Click("btnResetAlarm")
         Assert.Equal(New Byte() {26, 1}, Last("TX").ByteArray)
@@ -268,7 +268,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job8_PaintHandlersAndTimers()
+    Public Sub PaintHandlersAndTimers()
         ' power LED blinking, fault LED blinking, smoke at the alarm level: alarm LED blinking
         mMain.DataIn(Tg(edit:=Sub(a)
                                   a(P + 45) = 0
@@ -306,7 +306,7 @@ Public Class M01HTPSTests
     End Sub
 
     <Fact>
-    Public Sub Job9_LoggerWhileMenuShownAndOpen()
+    Public Sub LoggerWhileMenuShownAndOpen()
         mMain.DataIn(Tg(), Prm(), True) ' frmMain passes 0 today: no log
         Assert.Null(Last("Log"))
         mMain.DataIn(Tg(), Prm(sLog:="1"), True)

@@ -131,7 +131,7 @@ Public Class M06HTTSTests
 #Region "Jobs"
 
     <Fact>
-    Public Sub Job1_DataInDecodesAndShowsTheTelegram()
+    Public Sub DataInDecodesAndShowsTheTelegram()
         mMain.DataIn(Tg(6), Prm(), True)
         Assert.StartsWith("TITANUS TOP·SENS/a", mForm.Text)
         Assert.Contains(New Date(2024, 5, 17, 10, 30, 15).ToString(), mForm.Text)
@@ -160,14 +160,14 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job2_CaptionsFromParamInAndLoad()
+    Public Sub CaptionsFromParamInAndLoad()
         Assert.Equal("Datei", CType(Member(mForm, "MnuFileToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal(mRes(2), T("TabPage5"))
         Assert.Equal(mRes(13), T("btnResetAlarm01"))
     End Sub
 
     <Fact>
-    Public Sub Job3_FileMenusAndAutosaveOfLiveTelegrams()
+    Public Sub FileMenusAndAutosaveOfLiveTelegrams()
         Dim tg1 = Tg(6)
         mMain.DataIn(tg1, Prm(), True)
         Dim e = Last("Save")
@@ -191,7 +191,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReplayedFileIsNeitherAutosavedNorSavedOnClosing()
+    Public Sub ReplayedFileIsNeitherAutosavedNorSavedOnClosing()
         mMain.DataIn(Tg(6), Prm("C:\data\x.di4"), True)
         Assert.Contains("[C:\data\x.di4]", mForm.Text)
         mMain.DisplayClose()
@@ -200,7 +200,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReportAfterCommentDialog()
+    Public Sub ReportAfterCommentDialog()
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "frmReportComment")
@@ -220,7 +220,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SettingsRaiseEventsAndRedrawUnits()
+    Public Sub SettingsRaiseEventsAndRedrawUnits()
         mMain.DataIn(Tg(6), Prm(), True)
         Click("MnuCOMPortToolStripMenuItem")
         Assert.NotNull(Last("COM"))
@@ -239,7 +239,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job6_InfoAndHelp()
+    Public Sub InfoAndHelp()
         mMain.DataIn(Tg(6), Prm(), True)
         Click("MnuInfoToolStripMenuItem")
         Assert.Equal("TITANUS TOP·SENS/a", Last("Info").StringValue)
@@ -260,7 +260,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job7_ResetCommandsWithoutCrc()
+    Public Sub ResetCommandsWithoutCrc()
         mMain.DataIn(Tg(16), Prm(), True)
         Click("btnResetAlarm01")
         Assert.Equal(New Byte() {16, 1}, Last("TX").ByteArray)
@@ -273,7 +273,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job8_PaintHandlersAndTimers()
+    Public Sub PaintHandlersAndTimers()
         mMain.DataIn(Tg(6, edit:=Sub(a) a(P + 9) = 1), Prm(), True) ' fault LED blinking
         Dim rx = Member(mForm, "tmrLED_RX")
         Assert.Equal(Color.Lime, C("picLED_RX").BackColor)
@@ -303,7 +303,7 @@ Public Class M06HTTSTests
     End Sub
 
     <Fact>
-    Public Sub Job9_LoggerWhileOpen()
+    Public Sub LoggerWhileOpen()
         mMain.DataIn(Tg(6), Prm(sLog:="1"), True)
         Dim e = Last("Log")
         Assert.Equal("TopSens_a2", e.StringValue2)

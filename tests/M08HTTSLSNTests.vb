@@ -130,7 +130,7 @@ Public Class M08HTTSLSNTests
 #Region "Jobs"
 
     <Fact>
-    Public Sub Job1_DataInDecodesAndShowsTheTelegram()
+    Public Sub DataInDecodesAndShowsTheTelegram()
         mMain.DataIn(Tg(8), Prm(), True)
         Assert.StartsWith("TITANUS TOP·SENS LSNi", mForm.Text)
         Assert.Contains(New Date(2024, 5, 17, 10, 30, 15).ToString(), mForm.Text)
@@ -155,7 +155,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job2_CaptionsFromParamInAndLoad()
+    Public Sub CaptionsFromParamInAndLoad()
         Assert.Equal("Datei", CType(Member(mForm, "MnuFileToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal(mRes(2), T("TabPage3"))
         Assert.Equal(mRes(54) & " 2", T("TabPage2"))
@@ -163,7 +163,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job3_FileMenusAndAutosaveOfLiveTelegrams()
+    Public Sub FileMenusAndAutosaveOfLiveTelegrams()
         Dim tg1 = Tg(8)
         mMain.DataIn(tg1, Prm(), True)
         Dim e = Last("Save")
@@ -187,7 +187,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReplayedFileIsNeitherAutosavedNorSavedOnClosing()
+    Public Sub ReplayedFileIsNeitherAutosavedNorSavedOnClosing()
         mMain.DataIn(Tg(8), Prm("C:\data\x.di4"), True)
         Assert.Contains("[C:\data\x.di4]", mForm.Text)
         mMain.DisplayClose()
@@ -196,7 +196,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReportAfterCommentDialog()
+    Public Sub ReportAfterCommentDialog()
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "frmReportComment")
@@ -222,7 +222,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SettingsRaiseEventsAndRedrawUnits()
+    Public Sub SettingsRaiseEventsAndRedrawUnits()
         mMain.DataIn(Tg(8), Prm(), True)
         Click("MnuCOMPortToolStripMenuItem")
         Assert.NotNull(Last("COM"))
@@ -249,7 +249,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job6_InfoAndHelp()
+    Public Sub InfoAndHelp()
         mMain.DataIn(Tg(8), Prm(), True)
         Click("MnuInfoToolStripMenuItem")
         Assert.Equal("TITANUS TOP·SENS LSNi", Last("Info").StringValue)
@@ -266,7 +266,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job7_ResetCommandsWithoutCrc()
+    Public Sub ResetCommandsWithoutCrc()
         mMain.DataIn(Tg(28), Prm(), True)
         Click("btnResetAlarm01")
         Assert.Equal(New Byte() {28, 1}, Last("TX").ByteArray)
@@ -279,7 +279,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job8_PaintHandlersAndTimers()
+    Public Sub PaintHandlersAndTimers()
         mMain.DataIn(Tg(8, edit:=Sub(a) a(P + 13) = 1), Prm(), True) ' fault LED blinking
         Dim rx = Member(mForm, "tmrLED_RX")
         Assert.Equal(Color.Lime, C("picLED_RX").BackColor)
@@ -313,7 +313,7 @@ Public Class M08HTTSLSNTests
     End Sub
 
     <Fact>
-    Public Sub Job9_LoggerWhileOpen()
+    Public Sub LoggerWhileOpen()
         mMain.DataIn(Tg(8), Prm(sLog:="1"), True)
         Dim e = Last("Log")
         Assert.Equal("LSNi_TTS2", e.StringValue2)

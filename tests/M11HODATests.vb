@@ -125,7 +125,7 @@ Public Class M11HODATests
 #Region "Jobs"
 
     <Fact>
-    Public Sub Job1_DataInDecodesAndShowsTheTelegram()
+    Public Sub DataInDecodesAndShowsTheTelegram()
         mMain.DataIn(Tg(17, Sub(a) a(64) = 8), Prm(), True)
         Assert.StartsWith("OXY·SENS OA", mForm.Text)
         Assert.Contains(New Date(2024, 5, 17, 10, 30, 15).ToString(), mForm.Text)
@@ -154,7 +154,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job2_CaptionsFromParamInAndLoad()
+    Public Sub CaptionsFromParamInAndLoad()
         Assert.Equal("Datei", CType(Member(mForm, "MnuFileToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal(mRes(32) & " II", CType(Member(mForm, "MnuDetector2ToolStripMenuItem"), ToolStripItem).Text)
         Assert.Equal(mRes(1), T("TabPage1"))
@@ -168,7 +168,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job3_FileMenusAndAutosaveOfLiveTelegrams()
+    Public Sub FileMenusAndAutosaveOfLiveTelegrams()
         Dim tg1 = Tg(17)
         mMain.DataIn(tg1, Prm(), True)
         Dim e = Last("Save")
@@ -191,7 +191,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job3_FileTelegramIsNotAutosaved()
+    Public Sub FileTelegramIsNotAutosaved()
         mMain.DataIn(Tg(17), Prm("C:\data\x.di4"), True)
         Assert.EndsWith("[C:\data\x.di4]", mForm.Text)
         Assert.Null(Last("Save"))
@@ -199,7 +199,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReportAfterCommentDialog()
+    Public Sub ReportAfterCommentDialog()
         mMain.DataIn(Tg(17, Sub(a) a(45) = 4), Prm(), True) ' program fault active
         ClickThroughComment("MnuCreateToolStripMenuItem")
         Dim e = Last("Report")
@@ -215,7 +215,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job5_SettingsRaiseEvents()
+    Public Sub SettingsRaiseEvents()
         mMain.DataIn(Tg(17), Prm(), True)
         Click("MnuCOMPortToolStripMenuItem")
         Assert.NotNull(Last("COM"))
@@ -236,7 +236,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job6_InfoAndHelp()
+    Public Sub InfoAndHelp()
         mMain.DataIn(Tg(18), Prm(), True)
         Click("MnuInfoToolStripMenuItem")
         Assert.Equal("OXY·SENS OP", Last("Info").StringValue)
@@ -254,7 +254,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job7_ResetMessagesWithoutCrc()
+    Public Sub ResetMessagesWithoutCrc()
         mMain.DataIn(Tg(18), Prm(), True)
         Click("btnMessagesReset")
         Assert.Equal(New Byte() {18, 2}, Last("TX").ByteArray)
@@ -262,7 +262,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job8_RxLedLitByTelegramAndOffAfterTick()
+    Public Sub RxLedLitByTelegramAndOffAfterTick()
         mMain.DataIn(Tg(17), Prm(), True)
         Dim tmr = CType(Member(mForm, "tmrLED_RX"), Timer)
         Assert.Equal(Color.Lime, C("picLED_RX").BackColor)
@@ -273,7 +273,7 @@ Public Class M11HODATests
     End Sub
 
     <Fact>
-    Public Sub Job9_LoggerShowAndDataLogWhileLoggerOpen()
+    Public Sub LoggerShowAndDataLogWhileLoggerOpen()
         mMain.DataIn(Tg(17), Prm(), True)
         Assert.Null(Last("Log"))
         mMain.DataIn(Tg(17, Sub(a) a(44) = 2), Prm(sLog:="1"), True) ' O2 measurement defect

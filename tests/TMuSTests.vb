@@ -180,7 +180,7 @@ Public Class TMuSTests
 #End Region
 
     <Fact>
-    Public Sub Job1_FoundDevice_ShowsItself_PollsChain_ThenStatus()
+    Public Sub FoundDevice_ShowsItself_PollsChain_ThenStatus()
         Reply(Pay(1))
         Assert.Equal(New Byte() {24, 2, &H40, &HE2, 1, 0}, LastReq())
         Run(mMain, "tmrDisplay_Tick", Nothing, EventArgs.Empty)
@@ -203,7 +203,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job2_DeviceSettings_UserSave_Sends83_AndReturnsWhenReply4ShowsThem()
+    Public Sub DeviceSettings_UserSave_Sends83_AndReturnsWhenReply4ShowsThem()
         Chain()
         CType(C("TabControl1"), TabControl).SelectedIndex = 3
         Click("btnSettingsUser")
@@ -226,7 +226,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job3_AirflowSettings_UserSave_Sends84()
+    Public Sub AirflowSettings_UserSave_Sends84()
         Chain()
         CType(C("TabControl1"), TabControl).SelectedIndex = 3
         Click("btnSettingsAirflowUser")
@@ -245,7 +245,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job4_RelaySettings_UserAndCancelSwitchView()
+    Public Sub RelaySettings_UserAndCancelSwitchView()
         Chain()
         CType(C("TabControl1"), TabControl).SelectedTab = CType(C("TabPage5"), TabPage)
         Click("btnSettingsRelays1User")
@@ -257,7 +257,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job5_ResetAlarmAndMessages_SendCommand_AckReturnsTo4()
+    Public Sub ResetAlarmAndMessages_SendCommand_AckReturnsTo4()
         Chain()
         For Each b In {"btnResetAlarm:129", "btnMessagesReset:130"}
             Click(b.Split(":"c)(0))
@@ -269,7 +269,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job6_DeviceSearch_ListsAnsweringSerials_ChosenIsPolledNext()
+    Public Sub DeviceSearch_ListsAnsweringSerials_ChosenIsPolledNext()
         Chain()
         Modal(Sub() Click("MnuDeviceSearchToolStripMenuItem"), "*")
         Run(mT, "SendNextCommand")
@@ -277,7 +277,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job7_File_SaveLoad_XmlBothWays_CloseAsksInUserMode()
+    Public Sub File_SaveLoad_XmlBothWays_CloseAsksInUserMode()
         Chain()
         Dim sFile = Path.Combine(mDir, "MultiSens_" & SER & "_" & Format(Now, "yyyyMMdd") & ".di4")
         File.Delete(sFile) ' the autosave of reply 8 wrote the same name
@@ -296,7 +296,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job8_Settings_DegreesFahrenheit()
+    Public Sub Settings_DegreesFahrenheit()
         Chain()
         Click("MnuFahrenheitToolStripMenuItem")
         Reply(Dev(4))
@@ -305,7 +305,7 @@ Public Class TMuSTests
     End Sub
 
     <Fact>
-    Public Sub Job9_RxLed_AndBlinkingLed()
+    Public Sub RxLed_AndBlinkingLed()
         CType(M(mT, "tmrLED_RX"), Timer).Interval = 60000
         Chain()
         Assert.True(CType(M(mT, "tmrLED_RX"), Timer).Enabled)
