@@ -6,7 +6,7 @@ Imports Xunit
 
 ''' <summary>
 ''' 005_M07HTMS through clsM07HTMSMain as frmMain drives it: the test answers each evMakeDataTX
-''' request with a stamped reply (protocol.md: short frame, subcommand 2 extended, data from index 8
+''' request with a stamped reply (as clsM07HTMSData reads it: short frame, subcommand 2 extended, data from index 8
 ''' / 10, CRC bytes left 0 as the display does not check them, PC time stamp and 16-bit sum).
 ''' </summary>
 Public Class M07HTMSTests

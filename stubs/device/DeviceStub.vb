@@ -184,7 +184,7 @@ Module DeviceStub
         Next
     End Sub
 
-    ' Warns when a payload has another size than DIAG4 takes for its device (protocol.md).
+    ' Warns when a payload has another size than DIAG4 takes for its device (the sizes frmMain.RcvDataShow checks).
     Private Sub CheckSize(ByVal a() As Byte, ByVal n As Integer)
         Dim iWant As Integer = 0
         Select Case a(0)
