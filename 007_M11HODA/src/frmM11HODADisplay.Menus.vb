@@ -2,7 +2,7 @@ Partial Public Class frmM11HODADisplay
     Inherits System.Windows.Forms.Form
 
     '********************************************************************************************************
-    '   Part 4: RX LED, O2 scale, autosave, help, data log, menu handlers
+    '   RX LED, O2 scale, autosave, help, data log, menu handlers
     '********************************************************************************************************
 
 #Region "RX LED and scale"
