@@ -605,8 +605,8 @@ Partial Public Class frmM07HTMSDisplay
                     uwVolt = numFanVoltageUser.Value * 1000
                 ElseIf (Single.IsNaN(.GetUFanSetPointHigh) Or _
                         Single.IsInfinity(.GetUFanSetPointHigh)) Then
-                    ' 0x2328 is 9000 mV. It replaces a set point that CUShort cannot convert.
-                    uwVolt = &H2328   '9V
+                    ' The standard 9000 mV replaces a set point that CUShort cannot convert.
+                    uwVolt = STD_FAN_VOLTAGE
                 Else
                     uwVolt = CUShort(.GetUFanSetPointHigh)
                 End If
@@ -630,9 +630,9 @@ Partial Public Class frmM07HTMSDisplay
                     uwVolt = numAirPressureUser.Value
                 ElseIf (Single.IsNaN(.GetAirPressureSetPoint) Or _
                         Single.IsInfinity(.GetAirPressureSetPoint)) Then
-                    ' 0x3F5 equals STD_AIR_PRESSURE, 1013. It replaces a NaN or infinite set
+                    ' The standard 1013 hPa replaces a NaN or infinite set
                     ' point.
-                    uwVolt = &H3F5     '1013
+                    uwVolt = STD_AIR_PRESSURE
                 Else
                     uwVolt = CUShort(.GetAirPressureSetPoint)
                 End If

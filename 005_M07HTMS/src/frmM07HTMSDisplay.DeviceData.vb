@@ -512,8 +512,8 @@ Partial Public Class frmM07HTMSDisplay
 				numFaultDelaySecondsUser.Maximum = CDec(59)
 
 				lblAlarmPreLevel.Text = Format(.GetPreAlarmThreshold, "#0")
-				numAlarmPreLevelUser.Minimum = mlngBLOW_TIME_MIN
-				numAlarmPreLevelUser.Maximum = 80
+				numAlarmPreLevelUser.Minimum = mlngPRE_ALARM_TRESHOLD_MIN
+				numAlarmPreLevelUser.Maximum = mlngPRE_ALARM_TRESHOLD_MAX
 
 				chkFaultLatch.Checked = (.GetFailureStorageIsOn <> 0)
 				chkDynamicAirflow.Checked = (.GetDynFlowIsOn <> 0)
@@ -527,20 +527,20 @@ Partial Public Class frmM07HTMSDisplay
 					lblGeoHeight.Text = .GetAltitude
 					' Metric limits are 0 to 9000; the imperial limits are the same range
 					' converted.
-					numGeoHeightUser.Minimum = CDec(mclsCR.ObsConverter(0, False))
-					numGeoHeightUser.Maximum = CDec(mclsCR.ObsConverter(9000, False))
+					numGeoHeightUser.Minimum = CDec(mclsCR.ObsConverter(mlngALTITUDE_MIN, False))
+					numGeoHeightUser.Maximum = CDec(mclsCR.ObsConverter(mlngALTITUDE_MAX, False))
 					dblTemp = CSng(mclsCR.ObsConverter(.GetAltitude, True))
 					lblGeoHeightU.Text = maText(87) & " (" & Format(dblTemp, "0") & " " & maText(88) & ")"
 				Else
 					lblGeoHeight.Text = .GetAltitude
-					numGeoHeightUser.Minimum = CDec(0)
-					numGeoHeightUser.Maximum = CDec(9000)
+					numGeoHeightUser.Minimum = CDec(mlngALTITUDE_MIN)
+					numGeoHeightUser.Maximum = CDec(mlngALTITUDE_MAX)
 					lblGeoHeightU.Text = maText(87) & ""
 				End If
 
 				lblAirPressure.Text = .GetAirPressureSetPoint
-				numAirPressureUser.Minimum = CDec(700)
-				numAirPressureUser.Maximum = CDec(1400)
+				numAirPressureUser.Minimum = CDec(mlngAIR_PRESSURE_MIN)
+				numAirPressureUser.Maximum = CDec(mlngAIR_PRESSURE_MAX)
 
 				' Divided by 1000 with one decimal; 12500 shows as 12.5.
 				lblFanVoltage.Text = Format(.GetUFanSetPointHigh / 1000, "0.0")
@@ -565,7 +565,7 @@ Partial Public Class frmM07HTMSDisplay
 
 				' Starts with five sampling points and subtracts one for each point whose minimum
 				' or maximum is not above zero.
-				mintArrayRecords = 5
+				mintArrayRecords = mintNUM_OF_HOLES_MAX
 
 				If .GetSuckTime1Min > 0 And .GetSuckTime1Max > 0 Then
 					' Transport time is the value * 2 / 100; 150 gives 3.0.
@@ -610,7 +610,7 @@ Partial Public Class frmM07HTMSDisplay
 				' when the cancel button is hidden.
 				mintNumberOfHoles = CShort(mintArrayRecords)
 				If TabControl1.SelectedIndex = 3 AndAlso btnRoomIdentCancel.Visible = False Then
-					If mintNumberOfHoles < 2 Then
+					If mintNumberOfHoles < mintNUM_OF_HOLES_MIN Then
 						btnRoomIdentTest.Visible = False
 					Else
 						btnRoomIdentTest.Visible = True

@@ -346,7 +346,7 @@ Partial Public Class frmM07HTMSDisplay
         btnSettingsRoomIdentSave.Visible = False
         btnRoomIdentCancel.Visible = False
         btnRoomIdentLearn.Visible = True
-        btnRoomIdentTest.Visible = (mintNumberOfHoles >= 2)
+        btnRoomIdentTest.Visible = (mintNumberOfHoles >= mintNUM_OF_HOLES_MIN)
     End Sub
 
 #End Region

@@ -718,13 +718,13 @@ Partial Public Class frmM07HTMSDisplay
         Me.numFanVoltageUser.DecimalPlaces = 1
         Me.numFanVoltageUser.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.numFanVoltageUser.Location = New System.Drawing.Point(339, 4)
-        Me.numFanVoltageUser.Maximum = New Decimal(New Integer() {mlngAIR_PRESSURE_MAX, 0, 0, 0})
-        Me.numFanVoltageUser.Minimum = New Decimal(New Integer() {mlngAIR_PRESSURE_MIN, 0, 0, 0})
+        Me.numFanVoltageUser.Maximum = New Decimal(New Integer() {1400, 0, 0, 0})
+        Me.numFanVoltageUser.Minimum = New Decimal(New Integer() {700, 0, 0, 0})
         Me.numFanVoltageUser.Name = "numFanVoltageUser"
         Me.numFanVoltageUser.Size = New System.Drawing.Size(75, 20)
         Me.numFanVoltageUser.TabIndex = 79
         Me.numFanVoltageUser.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.numFanVoltageUser.Value = New Decimal(New Integer() {mlngAIR_PRESSURE_MIN, 0, 0, 0})
+        Me.numFanVoltageUser.Value = New Decimal(New Integer() {700, 0, 0, 0})
         'lblFanVoltageU
         Me.lblFanVoltageU.AutoSize = True
         Me.lblFanVoltageU.ImeMode = System.Windows.Forms.ImeMode.NoControl

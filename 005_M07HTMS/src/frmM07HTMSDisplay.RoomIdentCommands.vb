@@ -268,7 +268,7 @@ Partial Public Class frmM07HTMSDisplay
                               ByRef bErr As Boolean)
 
         ' i.O ! ist Mindestens 2 größer
-        If objSmallHole.Value + 2 > objBigHole.Value Then
+        If objSmallHole.Value + mintTRANSPORT_TIME_DIFF_MIN > objBigHole.Value Then
             objBigHole.BackColor = Color.Yellow
             bErr = True
         End If

@@ -354,7 +354,7 @@ Partial Class frmM07HTMSDisplay
         '
         Me.lblBlowOutTimeU.AutoSize = True
         Me.lblBlowOutTimeU.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblBlowOutTimeU.Location = New System.Drawing.Point(525, mlngPRE_ALARM_TRESHOLD_MAX)
+        Me.lblBlowOutTimeU.Location = New System.Drawing.Point(525, 80)
         Me.lblBlowOutTimeU.Name = "lblBlowOutTimeU"
         Me.lblBlowOutTimeU.Size = New System.Drawing.Size(12, 13)
         Me.lblBlowOutTimeU.TabIndex = 127
@@ -476,7 +476,7 @@ Partial Class frmM07HTMSDisplay
         '
         'lblBlowOutTimeD
         '
-        Me.lblBlowOutTimeD.Location = New System.Drawing.Point(321, mlngPRE_ALARM_TRESHOLD_MAX)
+        Me.lblBlowOutTimeD.Location = New System.Drawing.Point(321, 80)
         Me.lblBlowOutTimeD.Name = "lblBlowOutTimeD"
         Me.lblBlowOutTimeD.Size = New System.Drawing.Size(140, 13)
         Me.lblBlowOutTimeD.TabIndex = 27
@@ -879,7 +879,7 @@ Partial Class frmM07HTMSDisplay
         Me.lblSerialDevice.Location = New System.Drawing.Point(605, 469)
         Me.lblSerialDevice.Name = "lblSerialDevice"
         Me.lblSerialDevice.Size = New System.Drawing.Size(87, 18)
-        Me.lblSerialDevice.TabIndex = mlngPRE_ALARM_TRESHOLD_MAX
+        Me.lblSerialDevice.TabIndex = 80
         Me.lblSerialDevice.Text = "0"
         Me.lblSerialDevice.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -588,7 +588,7 @@ Partial Class frmM07HTMSDisplay
         '
         Me.lblLSN_LEDFault01.AutoSize = True
         Me.lblLSN_LEDFault01.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.lblLSN_LEDFault01.Location = New System.Drawing.Point(107, mlngPRE_ALARM_TRESHOLD_MAX)
+        Me.lblLSN_LEDFault01.Location = New System.Drawing.Point(107, 80)
         Me.lblLSN_LEDFault01.Name = "lblLSN_LEDFault01"
         Me.lblLSN_LEDFault01.Size = New System.Drawing.Size(44, 13)
         Me.lblLSN_LEDFault01.TabIndex = 24
@@ -861,7 +861,7 @@ Partial Class frmM07HTMSDisplay
         Me.picRoomIdentA.BackColor = System.Drawing.Color.White
         Me.picRoomIdentA.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.picRoomIdentA.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.picRoomIdentA.Location = New System.Drawing.Point(mlngPRE_ALARM_TRESHOLD_MAX, 27)
+        Me.picRoomIdentA.Location = New System.Drawing.Point(80, 27)
         Me.picRoomIdentA.Name = "picRoomIdentA"
         Me.picRoomIdentA.Size = New System.Drawing.Size(26, 10)
         Me.picRoomIdentA.TabIndex = 18
