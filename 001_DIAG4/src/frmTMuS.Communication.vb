@@ -728,7 +728,7 @@ Partial Public Class frmTMuS
                    Single.IsInfinity(gclsTMuSData.AdjAirPressure) Then
 
                     ' Falls back to 1013 so that a NaN or infinite stored pressure is never sent.
-                    sngTemp = 1013
+                    sngTemp = STD_AIR_PRESSURE
                 Else
                     sngTemp = gclsTMuSData.AdjAirPressure
                 End If
@@ -837,7 +837,7 @@ Partial Public Class frmTMuS
             ' &H81 to &H84 rejoin at 4.
             Select Case mbytCmdReceived
                 Case 1   'Power up
-                    If ShowCommand01() <> 0 Then Exit Sub
+                    If ShowCommand01() <> gERR_NO Then Exit Sub
                     Led_RX_On()
 
                     mbytCmdNext = 2
@@ -849,7 +849,7 @@ Partial Public Class frmTMuS
                     Exit Sub
 
                 Case 2 'Power up
-                    If ShowCommand02() <> 0 Then Exit Sub
+                    If ShowCommand02() <> gERR_NO Then Exit Sub
                     Led_RX_On()
 
                     mbytCmdNext = 4
@@ -859,7 +859,7 @@ Partial Public Class frmTMuS
                     Exit Sub
 
                 Case 4  'initial short answer   Hexcode: &H04
-                    If ShowCommand04() <> 0 Then Exit Sub
+                    If ShowCommand04() <> gERR_NO Then Exit Sub
                     Led_RX_On()
 
                     mbytCmdNext = 5
@@ -869,7 +869,7 @@ Partial Public Class frmTMuS
                     Exit Sub
 
                 Case 5    'initial short answer   Hexcode: &H05
-                    If ShowCommand05() <> 0 Then Exit Sub
+                    If ShowCommand05() <> gERR_NO Then Exit Sub
                     Led_RX_On()
 
                     mbytCmdNext = 7
@@ -879,7 +879,7 @@ Partial Public Class frmTMuS
                     Exit Sub
 
                 Case 7   'initial short answer   Hexcode: &H07
-                    If ShowCommand07() <> 0 Then Exit Sub
+                    If ShowCommand07() <> gERR_NO Then Exit Sub
                     Led_RX_On()
 
                     mbytCmdNext = 8

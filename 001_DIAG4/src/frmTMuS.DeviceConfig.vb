@@ -261,9 +261,9 @@ Partial Public Class frmTMuS
             lblSerialDevice.Text = CStr(gclsTMuSData.SerialNumber)
             SerialNumberChoosen = gclsTMuSData.SerialNumber
 
-            ShowCommand01 = 0
+            ShowCommand01 = gERR_NO
         Catch ex As Exception
-            ShowCommand01 = -1
+            ShowCommand01 = gERR_OW_ERR
         End Try
     End Function
 
@@ -325,11 +325,11 @@ Partial Public Class frmTMuS
             lblSoftwareAirflowModuleLeg.Visible = bAirflow
 
             objTMuSData = Nothing
-            ShowCommand02 = 0
+            ShowCommand02 = gERR_NO
         Catch ex As Exception
             ' Returns 0 on success and -1 on any exception; labels set before the failure keep
             ' their new text.
-            ShowCommand02 = -1
+            ShowCommand02 = gERR_OW_ERR
         End Try
     End Function
 

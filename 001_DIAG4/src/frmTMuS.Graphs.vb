@@ -323,11 +323,11 @@ Partial Public Class frmTMuS
 
             End With
 
-            e = 0
+            e = gERR_NO
 
         Catch ex As Exception
 
-            e = -1
+            e = gERR_OW_ERR
         Finally
 
         End Try

@@ -309,11 +309,11 @@ Partial Public Class frmTMuS
 
                 'ANALYSIS LEVEL
                 If (numAnalysisLevelUser.Visible = True) And (.DeviceHasPatternDetection = True) Then
-                    If (20 < .AdjAnalysisLimitMin) Or _
-                        (20 > .AdjAnalysisLimitMax) Then
+                    If (STD_ANALYSIS_LEVEL < .AdjAnalysisLimitMin) Or _
+                        (STD_ANALYSIS_LEVEL > .AdjAnalysisLimitMax) Then
                         bValueInvalid = True
                     Else
-                        numAnalysisLevelUser.Value = 20
+                        numAnalysisLevelUser.Value = STD_ANALYSIS_LEVEL
                     End If
                 End If
 
@@ -340,8 +340,8 @@ Partial Public Class frmTMuS
                             (iFaultDelay100s > .AdjFaultDelayMax) Then
                             bValueInvalid = True
                         Else
-                            numFaultDelayMinutesUser.Value = 1
-                            numFaultDelaySecondsUser.Value = 40
+                            numFaultDelayMinutesUser.Value = STD_FAULT_DELAY_MINUTES
+                            numFaultDelaySecondsUser.Value = STD_FAULT_DELAY_SECONDS
                         End If
                     End If
                 End If
@@ -450,11 +450,11 @@ Partial Public Class frmTMuS
                     End If
 
                     If (numGeoHeightUser.Visible = True) Then
-                        If (0 < .AdjAltitudeMin) Or _
-                            (0 > .AdjAltitudeMax) Then
+                        If (STD_GEODETIC_HEIGHT < .AdjAltitudeMin) Or _
+                            (STD_GEODETIC_HEIGHT > .AdjAltitudeMax) Then
                             bValueInvalid = True
                         Else
-                            numGeoHeightUser.Value = 0
+                            numGeoHeightUser.Value = STD_GEODETIC_HEIGHT
                         End If
                     End If
 
