@@ -463,7 +463,7 @@ Public Class clsTMuSData
         Public DeviceConfig As Byte 'bit0:Bargraph, bit1:PreAlarm, bit2:InfoAlarm, bit3:Airflow, bit4:Dynamic Airflow, bit5:Logic Sensitivity, bit6:Pattern Detection
         Public DeviceLEDs1 As Byte
         Public DeviceLEDs2 As Byte
-        Public RelayStates As Byte 'Illusion(bit0), Fault (bit1), Alarm (bit2)   'I099U-1733 Exchange bits 1&2
+        Public RelayStates As Byte 'Illusion(bit0), Fault (bit1), Alarm (bit2)   'Exchange bits 1&2
         Public ObsBargraph As Byte
         Public ObsValue As Single
         Public AirflowPercent As Single
