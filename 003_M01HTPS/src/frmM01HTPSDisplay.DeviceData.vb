@@ -292,9 +292,9 @@ Partial Public Class frmM01HTPSDisplay
     ''' <param name="adata">data</param>
     ''' =======================================================================
     Private Sub ShowDeviceData(ByRef adata() As Byte)
-        Dim sStartValue As String
-        Dim hours As Integer
-        Dim minutes As Integer
+        Dim sFaultDelayText As String
+        Dim iMinutes As Integer
+        Dim iSeconds As Integer
 
         ' Any exception is swallowed. Controls already updated keep the new frame, and the rest
         ' keep the previous one.
@@ -610,26 +610,26 @@ Partial Public Class frmM01HTPSDisplay
             lblAirflowThreshold.Visible = reP62.HasAirFlow
 
             ' P13: FaultDelay
-            hours = (reP62.FaultDelay \ 60)
-            minutes = reP62.FaultDelay Mod 60
-            sStartValue = ""
+            iMinutes = (reP62.FaultDelay \ 60)
+            iSeconds = reP62.FaultDelay Mod 60
+            sFaultDelayText = ""
 
             If reP62.FaultDelay = 0 Then
-                sStartValue = 0 & " " & msLang_Seconds
+                sFaultDelayText = 0 & " " & msLang_Seconds
             Else
-                If hours > 0 Then
-                    sStartValue = sStartValue & hours & " " & msLang_Minutes
+                If iMinutes > 0 Then
+                    sFaultDelayText = sFaultDelayText & iMinutes & " " & msLang_Minutes
                 End If
-                If minutes > 0 Then
-                    If hours > 0 Then
-                        sStartValue = sStartValue & " " & minutes & " " & msLang_Seconds
+                If iSeconds > 0 Then
+                    If iMinutes > 0 Then
+                        sFaultDelayText = sFaultDelayText & " " & iSeconds & " " & msLang_Seconds
                     Else
-                        sStartValue = sStartValue & minutes & " " & msLang_Seconds
+                        sFaultDelayText = sFaultDelayText & iSeconds & " " & msLang_Seconds
                     End If
                 End If
             End If
 
-            lblFaultDelay.Text = sStartValue
+            lblFaultDelay.Text = sFaultDelayText
             ' The fault delay is shown only for devices with airflow.
             lblFaultDelayD.Visible = reP62.HasAirFlow
             lblFaultDelay.Visible = reP62.HasAirFlow

@@ -14,9 +14,9 @@ Partial Public Class frmM06HTTSDisplay
 		' Any exception ends the update at that point and is discarded without a message. Controls
 		' after the failing line keep the values from the previous refresh.
 		Try
-			Dim sTime As String
-			Dim iHour As Integer
-			Dim iMinute As Integer
+			Dim sFaultDelayText As String
+			Dim iMinutes As Integer
+			Dim iSeconds As Integer
 
 			With mclsM06HTTSData
 				'set the title of the form
@@ -517,41 +517,41 @@ Partial Public Class frmM06HTTSDisplay
                 End If
 
 				'we get the time in seconds. we need to convert it to minutes, seconds etc
-				iHour = .FaultDelay(0) \ 60 'get the integral part
-				iMinute = .FaultDelay(0) Mod 60 'get the fractional part
-				sTime = ""
+				iMinutes = .FaultDelay(0) \ 60 'get the integral part
+				iSeconds = .FaultDelay(0) Mod 60 'get the fractional part
+				sFaultDelayText = ""
 				If .FaultDelay(0) = 0 Then
-					sTime = 0 & " " & msLang_Seconds
+					sFaultDelayText = 0 & " " & msLang_Seconds
 				Else
-					If iHour > 0 Then sTime = sTime & iHour & " " & msLang_Minutes
-					If iMinute > 0 Then
-						If iHour > 0 Then
-							sTime = sTime & " " & iMinute & " " & msLang_Seconds
+					If iMinutes > 0 Then sFaultDelayText = sFaultDelayText & iMinutes & " " & msLang_Minutes
+					If iSeconds > 0 Then
+						If iMinutes > 0 Then
+							sFaultDelayText = sFaultDelayText & " " & iSeconds & " " & msLang_Seconds
 						Else
-							sTime = sTime & iMinute & " " & msLang_Seconds
+							sFaultDelayText = sFaultDelayText & iSeconds & " " & msLang_Seconds
 						End If
 					End If
 				End If
-				lblFaultDelay01.Text = sTime
+				lblFaultDelay01.Text = sFaultDelayText
 				
 				' This is the same minutes and seconds split for the second detector. For example,
 				' 61 gives "1 Minutes 1 Seconds".
-				iHour = .FaultDelay(1) \ 60 'get the integral part
-				iMinute = .FaultDelay(1) Mod 60 'get the fractional part
-				sTime = ""
+				iMinutes = .FaultDelay(1) \ 60 'get the integral part
+				iSeconds = .FaultDelay(1) Mod 60 'get the fractional part
+				sFaultDelayText = ""
 				If .FaultDelay(1) = 0 Then
-					sTime = 0 & " " & msLang_Seconds
+					sFaultDelayText = 0 & " " & msLang_Seconds
 				Else
-					If iHour > 0 Then sTime = sTime & iHour & " " & msLang_Minutes
-					If iMinute > 0 Then
-						If iHour > 0 Then
-							sTime = sTime & " " & iMinute & " " & msLang_Seconds
+					If iMinutes > 0 Then sFaultDelayText = sFaultDelayText & iMinutes & " " & msLang_Minutes
+					If iSeconds > 0 Then
+						If iMinutes > 0 Then
+							sFaultDelayText = sFaultDelayText & " " & iSeconds & " " & msLang_Seconds
 						Else
-							sTime = sTime & iMinute & " " & msLang_Seconds
+							sFaultDelayText = sFaultDelayText & iSeconds & " " & msLang_Seconds
 						End If
 					End If
 				End If
-				lblFaultDelay02.Text = sTime
+				lblFaultDelay02.Text = sFaultDelayText
 
 				lblSerialDetector01.Text = CStr(.SerialNumberDetector(0))
 				lblSerialDetector02.Text = CStr(.SerialNumberDetector(1))

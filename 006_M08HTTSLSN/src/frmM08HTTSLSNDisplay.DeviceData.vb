@@ -11,7 +11,7 @@ Partial Public Class frmM08HTTSLSNDisplay
     Private Sub ShowDeviceData(ByRef adata() As Byte)
 
         Try
-            Dim sTestTime As String
+            Dim sFaultDelayText As String
             Dim iMinutes As Integer
             Dim iSeconds As Integer
 
@@ -386,42 +386,42 @@ Partial Public Class frmM08HTTSLSNDisplay
                 ' <seconds>" and 0 gives "0 <seconds>". A negative delay gives neither part above
                 ' zero, so the label ends up empty.
                 iSeconds = .FaultDelay(0) Mod 60
-                sTestTime = ""
+                sFaultDelayText = ""
                 If .FaultDelay(0) = 0 Then
-                    sTestTime = 0 & " " & msLang_Seconds
+                    sFaultDelayText = 0 & " " & msLang_Seconds
                 Else
                     If iMinutes > 0 Then
-                        sTestTime = sTestTime & iMinutes & " " & msLang_Minutes
+                        sFaultDelayText = sFaultDelayText & iMinutes & " " & msLang_Minutes
                     End If
                     If iSeconds > 0 Then
                         If iMinutes > 0 Then
-                            sTestTime = sTestTime & " " & iSeconds & " " & msLang_Seconds
+                            sFaultDelayText = sFaultDelayText & " " & iSeconds & " " & msLang_Seconds
                         Else
-                            sTestTime = sTestTime & iSeconds & " " & msLang_Seconds
+                            sFaultDelayText = sFaultDelayText & iSeconds & " " & msLang_Seconds
                         End If
                     End If
                 End If
-                lblFaultDelay01.Text = sTestTime
+                lblFaultDelay01.Text = sFaultDelayText
                 ' This is the same formatting as for detector 1. Any change to the format has to
                 ' be made in both places.
                 iMinutes = .FaultDelay(1) \ 60
                 iSeconds = .FaultDelay(1) Mod 60
-                sTestTime = ""
+                sFaultDelayText = ""
                 If .FaultDelay(1) = 0 Then
-                    sTestTime = 0 & " " & msLang_Seconds
+                    sFaultDelayText = 0 & " " & msLang_Seconds
                 Else
                     If iMinutes > 0 Then
-                        sTestTime = sTestTime & iMinutes & " " & msLang_Minutes
+                        sFaultDelayText = sFaultDelayText & iMinutes & " " & msLang_Minutes
                     End If
                     If iSeconds > 0 Then
                         If iMinutes > 0 Then
-                            sTestTime = sTestTime & " " & iSeconds & " " & msLang_Seconds
+                            sFaultDelayText = sFaultDelayText & " " & iSeconds & " " & msLang_Seconds
                         Else
-                            sTestTime = sTestTime & iSeconds & " " & msLang_Seconds
+                            sFaultDelayText = sFaultDelayText & iSeconds & " " & msLang_Seconds
                         End If
                     End If
                 End If
-                lblFaultDelay02.Text = sTestTime
+                lblFaultDelay02.Text = sFaultDelayText
 
                 'Serial numbers and software versions
                 lblSerialDetector01.Text = .SerialNumberDetector(0)
