@@ -1222,7 +1222,7 @@ Partial Public Class frmMain
         ' everything buffered, keeps the telegram TelegramScan finds, drops echoes and bad
         ' checksums, stamps the PC time and passes the result to RcvDataShow. Any exception
         ' silently drops the telegram.
-        Dim strDate As System.DateTime
+        Dim dteNow As System.DateTime
         Dim iIndex As Integer
         Dim aRcvData As Byte()
         Dim aRcvBuffer As Byte()
@@ -1279,20 +1279,20 @@ Partial Public Class frmMain
             ReDim Preserve aRcvData(0 To aRcvData.GetUpperBound(0) + 7)
 
             'add device date and time
-            strDate = Now
+            dteNow = Now
             ' The array has grown by seven. The stamp starts at the former next-to-last byte,
             ' overwriting the two trailing bytes received, and the last two slots stay free for
             ' AddChkSum. Example: a 10-byte telegram (UBound 9) grows to UBound 16. Century and
             ' year go to 8 and 9, month through second to 10 to 14, and 15 and 16 take the new
             ' checksum. The checksum must be rebuilt because RcvDataShow drops data that fails
             ' TstChkSum. The fixed sizes checked there include these added bytes.
-            aRcvData(aRcvData.GetUpperBound(0) - 8) = CByte(strDate.Year \ 100) 'century
-            aRcvData(aRcvData.GetUpperBound(0) - 7) = CByte(strDate.Year Mod 100) 'year
-            aRcvData(aRcvData.GetUpperBound(0) - 6) = CByte(strDate.Month) 'month
-            aRcvData(aRcvData.GetUpperBound(0) - 5) = CByte(strDate.Day) 'day
-            aRcvData(aRcvData.GetUpperBound(0) - 4) = CByte(strDate.Hour) 'hour
-            aRcvData(aRcvData.GetUpperBound(0) - 3) = CByte(strDate.Minute) 'minute
-            aRcvData(aRcvData.GetUpperBound(0) - 2) = CByte(strDate.Second) 'second
+            aRcvData(aRcvData.GetUpperBound(0) - 8) = CByte(dteNow.Year \ 100) 'century
+            aRcvData(aRcvData.GetUpperBound(0) - 7) = CByte(dteNow.Year Mod 100) 'year
+            aRcvData(aRcvData.GetUpperBound(0) - 6) = CByte(dteNow.Month) 'month
+            aRcvData(aRcvData.GetUpperBound(0) - 5) = CByte(dteNow.Day) 'day
+            aRcvData(aRcvData.GetUpperBound(0) - 4) = CByte(dteNow.Hour) 'hour
+            aRcvData(aRcvData.GetUpperBound(0) - 3) = CByte(dteNow.Minute) 'minute
+            aRcvData(aRcvData.GetUpperBound(0) - 2) = CByte(dteNow.Second) 'second
 
             'add checksum
             modChecksum.AddChkSum(aRcvData)

@@ -750,27 +750,27 @@ Partial Public Class frmTMuS
     End Sub
     Private Sub SelectLanguage()
         ' Slot 0 stays 0. Slots 1 to 16 hold the values 3 to 18 passed to ChangeLanguageFiltered.
-        Dim lngActiveForms(16) As Byte
+        Dim abytUnsupportedLanguages(16) As Byte
 
         'only available forms
-        lngActiveForms(1) = 3
-        lngActiveForms(2) = 4
-        lngActiveForms(3) = 5
-        lngActiveForms(4) = 6
-        lngActiveForms(5) = 7
-        lngActiveForms(6) = 8
-        lngActiveForms(7) = 9
-        lngActiveForms(8) = 10
-        lngActiveForms(9) = 11
-        lngActiveForms(10) = 12
-        lngActiveForms(11) = 13
-        lngActiveForms(12) = 14
-        lngActiveForms(13) = 15
-        lngActiveForms(14) = 16
-        lngActiveForms(15) = 17
-        lngActiveForms(16) = 18
+        abytUnsupportedLanguages(1) = 3
+        abytUnsupportedLanguages(2) = 4
+        abytUnsupportedLanguages(3) = 5
+        abytUnsupportedLanguages(4) = 6
+        abytUnsupportedLanguages(5) = 7
+        abytUnsupportedLanguages(6) = 8
+        abytUnsupportedLanguages(7) = 9
+        abytUnsupportedLanguages(8) = 10
+        abytUnsupportedLanguages(9) = 11
+        abytUnsupportedLanguages(10) = 12
+        abytUnsupportedLanguages(11) = 13
+        abytUnsupportedLanguages(12) = 14
+        abytUnsupportedLanguages(13) = 15
+        abytUnsupportedLanguages(14) = 16
+        abytUnsupportedLanguages(15) = 17
+        abytUnsupportedLanguages(16) = 18
 
-        frmMain.ChangeLanguageFiltered(lngActiveForms)
+        frmMain.ChangeLanguageFiltered(abytUnsupportedLanguages)
 
     End Sub
     Private Sub MnuInfoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MnuInfoToolStripMenuItem.Click

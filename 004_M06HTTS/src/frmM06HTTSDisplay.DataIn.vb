@@ -112,7 +112,7 @@ Partial Public Class frmM06HTTSDisplay
     ''' fewer than 5, throws before any setting is applied, and the catch only resets the caption.
     ''' </summary>
     Friend Sub DataIn(ByVal aData() As Byte, ByVal asParam() As String, ByVal bAllowTX As Boolean)
-        Dim iDeviceType As Integer
+        Dim iDeviceNumber As Integer
         Try
             Dim oDevice As clsM06HTTSData = mclsM06HTTSData
 
@@ -121,10 +121,10 @@ Partial Public Class frmM06HTTSDisplay
             '2. 08 bytes, short reply
             If aData(1) = &HFFS Then
                 'full reply => aData[4] = DeviceNumber
-                iDeviceType = aData(4)
+                iDeviceNumber = aData(4)
             Else
                 'short reply => aData[2] = DeviceNumber
-                iDeviceType = aData(2)
+                iDeviceNumber = aData(2)
             End If
             ' asParam(6) is read before the bounds checks below, so asParam must hold at least
             ' seven entries. Mode 1 and mode 2 have their own name tables, and any other value
@@ -132,7 +132,7 @@ Partial Public Class frmM06HTTSDisplay
             ' "FCS-320-TT" in mode 1, "VENTUM PRO MAX" in mode 2 and "TITANUS TOP·SENS/a"
             ' otherwise.
             If CDbl(asParam(6)) = 1 Then
-                Select Case iDeviceType
+                Select Case iDeviceNumber
                     Case 5
                         oDevice.DeviceName = "FCS-320-TP"
                         oDevice.DeviceSaveName = "FCS-320-TP"
@@ -152,7 +152,7 @@ Partial Public Class frmM06HTTSDisplay
             ElseIf CDbl(asParam(6)) = 2 Then
                 Me.Icon = My.Resources.IconLupe_PA
 
-                Select Case iDeviceType
+                Select Case iDeviceNumber
                     Case 6 'VENTUM PRO MAX (HERE: power analyzering mode 2)
                         oDevice.DeviceName = "VENTUM PRO MAX"
                         oDevice.DeviceSaveName = "VentumProMax"
@@ -164,7 +164,7 @@ Partial Public Class frmM06HTTSDisplay
                         oDevice.DeviceSaveName = "Unknown"
                 End Select
             Else
-                Select Case iDeviceType
+                Select Case iDeviceNumber
                     Case 5
                         oDevice.DeviceName = "TITANUS PRO·SENS"
                         oDevice.DeviceSaveName = "ProSens"

@@ -53,16 +53,15 @@ Public Class frmDeviceSearch
         End Try
     End Sub
     Private Sub FillListbox(ByVal ui32Serial As UInt32)
-        Dim i As Integer, bAdd As Boolean
-        bAdd = False
+        Dim i As Integer, bAlreadyListed As Boolean
+        bAlreadyListed = False
         Try
             With lstSerialsFound
                 For i = 0 To .Items.Count - 1
-                    If ui32Serial = CType(.Items.Item(i), UInt32) Then bAdd = True
+                    If ui32Serial = CType(.Items.Item(i), UInt32) Then bAlreadyListed = True
                 Next
-                ' bAdd is True when the serial is already listed, so a duplicate only refreshes
-                ' the count.
-                If bAdd = False Then
+                ' A serial already listed only refreshes the count.
+                If bAlreadyListed = False Then
                     Dim Numbers(0 To .Items.Count) As UInt32
                     For i = 0 To .Items.Count
                         If i = .Items.Count Then

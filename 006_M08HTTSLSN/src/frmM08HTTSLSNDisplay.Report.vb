@@ -735,23 +735,23 @@ Partial Public Class frmM08HTTSLSNDisplay
 
         ' Each language sits at a fixed slot from 4 to 16. Slots 0 to 3 and 13 keep the Byte
         ' default of 0, and the evLanguage subscriber receives all 17 slots.
-        Dim iActiveLanguages(16) As Byte
+        Dim abytUnsupportedLanguages(16) As Byte
 
-        iActiveLanguages(4) = CType(clsCR.Language.German_DE, Byte)
-        iActiveLanguages(5) = CType(clsCR.Language.French_FR, Byte)
-        iActiveLanguages(6) = CType(clsCR.Language.English_GB, Byte)
-        iActiveLanguages(7) = CType(clsCR.Language.Spanish_ES, Byte)
-        iActiveLanguages(8) = CType(clsCR.Language.Italian_IT, Byte)
-        iActiveLanguages(9) = CType(clsCR.Language.Russian_RU, Byte)
-        iActiveLanguages(10) = CType(clsCR.Language.Czech_CZ, Byte)
-        iActiveLanguages(11) = CType(clsCR.Language.Polish_PL, Byte)
-        iActiveLanguages(12) = CType(clsCR.Language.Hungarian_HU, Byte)
+        abytUnsupportedLanguages(4) = CType(clsCR.Language.German_DE, Byte)
+        abytUnsupportedLanguages(5) = CType(clsCR.Language.French_FR, Byte)
+        abytUnsupportedLanguages(6) = CType(clsCR.Language.English_GB, Byte)
+        abytUnsupportedLanguages(7) = CType(clsCR.Language.Spanish_ES, Byte)
+        abytUnsupportedLanguages(8) = CType(clsCR.Language.Italian_IT, Byte)
+        abytUnsupportedLanguages(9) = CType(clsCR.Language.Russian_RU, Byte)
+        abytUnsupportedLanguages(10) = CType(clsCR.Language.Czech_CZ, Byte)
+        abytUnsupportedLanguages(11) = CType(clsCR.Language.Polish_PL, Byte)
+        abytUnsupportedLanguages(12) = CType(clsCR.Language.Hungarian_HU, Byte)
 
-        iActiveLanguages(14) = CType(clsCR.Language.Dutch_NL, Byte)
-        iActiveLanguages(15) = CType(clsCR.Language.Swedish_SE, Byte)
-        iActiveLanguages(16) = CType(clsCR.Language.Portuguese_PT, Byte)
+        abytUnsupportedLanguages(14) = CType(clsCR.Language.Dutch_NL, Byte)
+        abytUnsupportedLanguages(15) = CType(clsCR.Language.Swedish_SE, Byte)
+        abytUnsupportedLanguages(16) = CType(clsCR.Language.Portuguese_PT, Byte)
 
-        RaiseEvent evLanguage(iActiveLanguages)
+        RaiseEvent evLanguage(abytUnsupportedLanguages)
 
     End Sub
 

@@ -425,23 +425,23 @@ Partial Public Class frmM08HTTSLSNDisplay
 
         Try
             With mclsM08HTTSLSNData
-                Dim bVal As Integer
+                Dim iDeviceNumber As Integer
                 ' A second byte of &HFF marks a multiplex response, in which the device type sits
                 ' at index 4 instead of index 2. A multiplex frame therefore needs at least five
                 ' bytes, otherwise the Catch runs.
                 If (aData(1) = &HFF) Then
                     'multiplex response
-                    bVal = aData(4)
+                    iDeviceNumber = aData(4)
                 Else
                     'normal response
-                    bVal = aData(2)
+                    iDeviceNumber = aData(2)
                 End If
                 ' asParam must hold at least seven entries, because index 6 is read before the
                 ' bounds checks below. A shorter array or a non-numeric entry ends the method in
                 ' the Catch, which leaves the decoder, menus and LEDs untouched. A value of 1
                 ' selects the FAS-420 names, and any other number selects the LSNi names.
                 If CDbl(asParam(6)) = 1 Then
-                    Select Case bVal
+                    Select Case iDeviceNumber
                         ' Type codes 9, 20 and 21 all map to the same name, so a new code needs
                         ' its own Case.
                         Case 8
@@ -465,7 +465,7 @@ Partial Public Class frmM08HTTSLSNDisplay
                     End Select
                 Else
                     'LSNi
-                    Select Case bVal
+                    Select Case iDeviceNumber
                         ' Type codes 9, 20 and 21 share one display name and one save name here as
                         ' well.
                         Case 8
