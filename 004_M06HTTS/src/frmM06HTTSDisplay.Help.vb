@@ -301,7 +301,7 @@ Partial Public Class frmM06HTTSDisplay
                 'Set the cursor situation for all those cases we can
                 spb.Cursor = Cursors.Help
 
-            ElseIf ostring.Contains(LABELPREFIX) Then
+            ElseIf ostring.Contains("Label") Then
                 lbl = CType(objObject, System.Windows.Forms.Label)
 
                 'AFTER you have set Helpkeyword to control you can then get the helpstring and the helpkeyword

@@ -212,8 +212,8 @@ Partial Public Class frmM08HTTSLSNDisplay
         ' Any exception is swallowed, so passing something that is not a Control leaves it without
         ' a keyword and raises no error.
         Try
-            ' A PictureBox's ToString includes its type name, which the test below matches. Labels
-            ' are matched on LABELPREFIX instead.
+            ' A PictureBox's or a Label's ToString includes its type name, which the tests below
+            ' match.
             sObject = objObject.ToString
             ' The keyword is set before the type test, so a control that is neither a picture box
             ' nor a label still gets a keyword, but no help string and no help cursor.
@@ -226,7 +226,7 @@ Partial Public Class frmM08HTTSLSNDisplay
                 HelpProvider1.SetHelpString(DirectCast(objObject, Control), picControl.Name)
                 picControl.Cursor = Cursors.Help
 
-            ElseIf sObject.Contains(LABELPREFIX) Then
+            ElseIf sObject.Contains("Label") Then
                 lblControl = DirectCast(objObject, Label)
                 HelpProvider1.SetHelpString(DirectCast(objObject, Control), lblControl.Text)
                 lblControl.Cursor = Cursors.Help
