@@ -438,13 +438,13 @@ Partial Public Class frmM06HTTSDisplay
                 iLine = iLine + 1
                 asText(iLine) = vbTab & vbTab & fraMessagesMainboard.Text & F_BOLD
 
-                If .ErrorFlagsMainboardValid(2) = True Then
+                If .ErrorFlagsMainboardValid(FLT_MAINBOARD_COM_FAULT) = True Then
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(2), .ErrorFlagsMainboardSaved(2), lblErrMainboardComFault.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_MAINBOARD_COM_FAULT), .ErrorFlagsMainboardSaved(FLT_MAINBOARD_COM_FAULT), lblErrMainboardComFault.Text)
                 End If
-                If .ErrorFlagsMainboardValid(3) = True Then
+                If .ErrorFlagsMainboardValid(FLT_COMMON_ERROR) = True Then
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(3), .ErrorFlagsMainboardSaved(3), lblErrMainboardCommonError.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_COMMON_ERROR), .ErrorFlagsMainboardSaved(FLT_COMMON_ERROR), lblErrMainboardCommonError.Text)
                 End If
                 If .ErrorFlagsMainboardValid(5) = True Then
                     iLine = iLine + 1
@@ -457,31 +457,31 @@ Partial Public Class frmM06HTTSDisplay
                 asText(iLine) = vbTab & vbTab & fraDetector01.Text & " 1" & F_BOLD
 
                 iLine = iLine + 1
-                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(0), .ErrorFlagsDetectorSaved01(0), lblErrDetectorFault01.Text)
+                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(FLT_DETECTOR_FAULT), .ErrorFlagsDetectorSaved01(FLT_DETECTOR_FAULT), lblErrDetectorFault01.Text)
                 iLine = iLine + 1
-                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(1), .ErrorFlagsDetectorSaved01(1), lblErrProgramFault01.Text)
+                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(FLT_PROGRAM_FAULT), .ErrorFlagsDetectorSaved01(FLT_PROGRAM_FAULT), lblErrProgramFault01.Text)
                 iLine = iLine + 1
-                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(2), .ErrorFlagsDetectorSaved01(2), lblErrDetectorDusty01.Text)
+                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(FLT_DETECTOR_DUSTY), .ErrorFlagsDetectorSaved01(FLT_DETECTOR_DUSTY), lblErrDetectorDusty01.Text)
                 iLine = iLine + 1
-                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(3), .ErrorFlagsDetectorSaved01(3), lblErrAirPressure01.Text)
-                If .ErrorFlagsMainboardValid(0) = True Then
+                asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(FLT_AIR_PRESSURE), .ErrorFlagsDetectorSaved01(FLT_AIR_PRESSURE), lblErrAirPressure01.Text)
+                If .ErrorFlagsMainboardValid(FLT_DETECTOR_COM_FAULT_1) = True Then
                     iLine = iLine + 1
                     ' The communication fault of detector 1 comes from mainboard bit 0, and its
                     ' air-flow too-large and too-small entries come from mainboard bits 13 and 12.
                     ' Detector 2 uses bits 1, 15 and 14.
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(0), .ErrorFlagsMainboardSaved(0), lblErrDetectorComFault01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_DETECTOR_COM_FAULT_1), .ErrorFlagsMainboardSaved(FLT_DETECTOR_COM_FAULT_1), lblErrDetectorComFault01.Text)
                 End If
                 If .HasAirFlow(0) = True Then
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(4), .ErrorFlagsDetectorSaved01(4), lblErrAirflowLimit01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector01(FLT_AIRFLOW_TOO_LOW), .ErrorFlagsDetectorSaved01(FLT_AIRFLOW_TOO_LOW), lblErrAirflowLimit01.Text)
                 End If
-                If .ErrorFlagsMainboardValid(13) = True Then
+                If .ErrorFlagsMainboardValid(FLT_MAINBOARD_AIRFLOW_TOOLARGE_0) = True Then
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(13), .ErrorFlagsMainboardSaved(13), lblErrAirflowTooLarge01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_MAINBOARD_AIRFLOW_TOOLARGE_0), .ErrorFlagsMainboardSaved(FLT_MAINBOARD_AIRFLOW_TOOLARGE_0), lblErrAirflowTooLarge01.Text)
                 End If
-                If .ErrorFlagsMainboardValid(12) = True Then
+                If .ErrorFlagsMainboardValid(FLT_MAINBOARD_AIRFLOW_TOOSMALL_0) = True Then
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(12), .ErrorFlagsMainboardSaved(12), lblErrAirflowTooSmall01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_MAINBOARD_AIRFLOW_TOOSMALL_0), .ErrorFlagsMainboardSaved(FLT_MAINBOARD_AIRFLOW_TOOSMALL_0), lblErrAirflowTooSmall01.Text)
                 End If
 
                 iLine = iLine + 1
@@ -493,30 +493,30 @@ Partial Public Class frmM06HTTSDisplay
                     asText(iLine) = vbTab & vbTab & fraDetector01.Text & " 2" & F_BOLD
 
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(0), .ErrorFlagsDetectorSaved02(0), lblErrDetectorFault01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(FLT_DETECTOR_FAULT), .ErrorFlagsDetectorSaved02(FLT_DETECTOR_FAULT), lblErrDetectorFault01.Text)
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(1), .ErrorFlagsDetectorSaved02(1), lblErrProgramFault01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(FLT_PROGRAM_FAULT), .ErrorFlagsDetectorSaved02(FLT_PROGRAM_FAULT), lblErrProgramFault01.Text)
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(2), .ErrorFlagsDetectorSaved02(2), lblErrDetectorDusty01.Text)
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(FLT_DETECTOR_DUSTY), .ErrorFlagsDetectorSaved02(FLT_DETECTOR_DUSTY), lblErrDetectorDusty01.Text)
                     iLine = iLine + 1
-                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(3), .ErrorFlagsDetectorSaved02(3), lblErrAirPressure01.Text)
-                    If .ErrorFlagsMainboardValid(1) = True Then
+                    asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(FLT_AIR_PRESSURE), .ErrorFlagsDetectorSaved02(FLT_AIR_PRESSURE), lblErrAirPressure01.Text)
+                    If .ErrorFlagsMainboardValid(FLT_DETECTOR_COM_FAULT_2) = True Then
                         iLine = iLine + 1
                         ' Detector 2 reuses the detector 1 labels as its texts. Only the flag
                         ' indices differ.
-                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(1), .ErrorFlagsMainboardSaved(1), lblErrDetectorComFault01.Text)
+                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_DETECTOR_COM_FAULT_2), .ErrorFlagsMainboardSaved(FLT_DETECTOR_COM_FAULT_2), lblErrDetectorComFault01.Text)
                     End If
                     If .HasAirFlow(1) = True Then
                         iLine = iLine + 1
-                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(4), .ErrorFlagsDetectorSaved02(4), lblErrAirflowLimit01.Text)
+                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsDetector02(FLT_AIRFLOW_TOO_LOW), .ErrorFlagsDetectorSaved02(FLT_AIRFLOW_TOO_LOW), lblErrAirflowLimit01.Text)
                     End If
-                    If .ErrorFlagsMainboardValid(15) = True Then
+                    If .ErrorFlagsMainboardValid(FLT_MAINBOARD_AIRFLOW_TOOLARGE_1) = True Then
                         iLine = iLine + 1
-                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(15), .ErrorFlagsMainboardSaved(15), lblErrAirflowTooLarge01.Text)
+                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_MAINBOARD_AIRFLOW_TOOLARGE_1), .ErrorFlagsMainboardSaved(FLT_MAINBOARD_AIRFLOW_TOOLARGE_1), lblErrAirflowTooLarge01.Text)
                     End If
-                    If .ErrorFlagsMainboardValid(14) = True Then
+                    If .ErrorFlagsMainboardValid(FLT_MAINBOARD_AIRFLOW_TOOSMALL_1) = True Then
                         iLine = iLine + 1
-                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(14), .ErrorFlagsMainboardSaved(14), lblErrAirflowTooSmall01.Text)
+                        asText(iLine) = GetErrorMessage4Report(.ErrorFlagsMainboard(FLT_MAINBOARD_AIRFLOW_TOOSMALL_1), .ErrorFlagsMainboardSaved(FLT_MAINBOARD_AIRFLOW_TOOSMALL_1), lblErrAirflowTooSmall01.Text)
                     End If
                 End If
                 iLine = iLine + 1
@@ -590,8 +590,8 @@ Partial Public Class frmM06HTTSDisplay
         ' values. For example, 21.46 is formatted with "#0.0" as "21.5", followed by the unit text
         ' of label 17.
         RaiseEvent evSetTemperature(0)
-        lblTemperature01.Text = Format(mclsM06HTTSData.Temperature(0), "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & 17)
-        lblTemperature02.Text = Format(mclsM06HTTSData.Temperature(1), "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & 17)
+        lblTemperature01.Text = Format(mclsM06HTTSData.Temperature(0), "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_TEMPERATURE)
+        lblTemperature02.Text = Format(mclsM06HTTSData.Temperature(1), "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_TEMPERATURE)
 
     End Sub
     Private Sub MnuFahrenheitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MnuFahrenheitToolStripMenuItem.Click
@@ -601,8 +601,8 @@ Partial Public Class frmM06HTTSDisplay
         RaiseEvent evSetTemperature(1)
         ' The stored values stay in Celsius and are only converted for display, so switching back
         ' and forth does not accumulate rounding.
-        lblTemperature01.Text = mclsCR.Celsius2Fahrenheit(mclsM06HTTSData.Temperature(0), 1) & " " & GetLanguageTableLabelText(LABELPREFIX & 18)
-        lblTemperature02.Text = mclsCR.Celsius2Fahrenheit(mclsM06HTTSData.Temperature(1), 1) & " " & GetLanguageTableLabelText(LABELPREFIX & 18)
+        lblTemperature01.Text = mclsCR.Celsius2Fahrenheit(mclsM06HTTSData.Temperature(0), 1) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_TEMPERATURE_F)
+        lblTemperature02.Text = mclsCR.Celsius2Fahrenheit(mclsM06HTTSData.Temperature(1), 1) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_TEMPERATURE_F)
 
     End Sub
     Private Sub MnuMetricToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MnuMetricToolStripMenuItem.Click
@@ -616,20 +616,20 @@ Partial Public Class frmM06HTTSDisplay
         ' formatted without this test.
         If Single.IsNaN(mclsM06HTTSData.SmokeLevel(0)) = False Then
             ' "#0.000" always gives three decimals, so 0.05 is shown as "0.050".
-            lblSmokelevel01.Text = Format(mclsM06HTTSData.SmokeLevel(0), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & 49)
+            lblSmokelevel01.Text = Format(mclsM06HTTSData.SmokeLevel(0), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL)
         Else
-            lblSmokelevel01.Text = GetLanguageTableLabelText(LABELPREFIX & 58)
+            lblSmokelevel01.Text = GetLanguageTableLabelText(LABELPREFIX & conDEVICE_UNDEFINED)
         End If
-        lblSensitivity01.Text = Format(mclsM06HTTSData.Sensitivity(0), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & 49)
+        lblSensitivity01.Text = Format(mclsM06HTTSData.Sensitivity(0), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL)
         ' The graph label is copied from the sensitivity label so both show the same unit and
         ' number.
         lblGraph01_10.Text = lblSensitivity01.Text
         If Single.IsNaN(mclsM06HTTSData.SmokeLevel(1)) = False Then
-            lblSmokelevel02.Text = Format(mclsM06HTTSData.SmokeLevel(1), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & 49)
+            lblSmokelevel02.Text = Format(mclsM06HTTSData.SmokeLevel(1), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL)
         Else
-            lblSmokelevel02.Text = GetLanguageTableLabelText(LABELPREFIX & 58)
+            lblSmokelevel02.Text = GetLanguageTableLabelText(LABELPREFIX & conDEVICE_UNDEFINED)
         End If
-        lblSensitivity02.Text = Format(mclsM06HTTSData.Sensitivity(1), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & 49)
+        lblSensitivity02.Text = Format(mclsM06HTTSData.Sensitivity(1), "#0.000") & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL)
         lblGraph03_10.Text = lblSensitivity02.Text
 
     End Sub
@@ -643,18 +643,18 @@ Partial Public Class frmM06HTTSDisplay
         ' This is the imperial counterpart of the metric handler. It applies the same NaN rule,
         ' uses ObsConverter for the numbers and label 50 for the unit.
         If Single.IsNaN(mclsM06HTTSData.SmokeLevel(0)) = False Then
-            lblSmokelevel01.Text = mclsCR.ObsConverter(mclsM06HTTSData.SmokeLevel(0), False) & " " & GetLanguageTableLabelText(LABELPREFIX & 50)
+            lblSmokelevel01.Text = mclsCR.ObsConverter(mclsM06HTTSData.SmokeLevel(0), False) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL_OBS)
         Else
-            lblSmokelevel01.Text = GetLanguageTableLabelText(LABELPREFIX & 58)
+            lblSmokelevel01.Text = GetLanguageTableLabelText(LABELPREFIX & conDEVICE_UNDEFINED)
         End If
-        lblSensitivity01.Text = mclsCR.ObsConverter(mclsM06HTTSData.Sensitivity(0), False) & " " & GetLanguageTableLabelText(LABELPREFIX & 50)
+        lblSensitivity01.Text = mclsCR.ObsConverter(mclsM06HTTSData.Sensitivity(0), False) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL_OBS)
         lblGraph01_10.Text = lblSensitivity01.Text
         If Single.IsNaN(mclsM06HTTSData.SmokeLevel(1)) = False Then
-            lblSmokelevel02.Text = mclsCR.ObsConverter(mclsM06HTTSData.SmokeLevel(1), False) & " " & GetLanguageTableLabelText(LABELPREFIX & 50)
+            lblSmokelevel02.Text = mclsCR.ObsConverter(mclsM06HTTSData.SmokeLevel(1), False) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL_OBS)
         Else
-            lblSmokelevel02.Text = GetLanguageTableLabelText(LABELPREFIX & 58)
+            lblSmokelevel02.Text = GetLanguageTableLabelText(LABELPREFIX & conDEVICE_UNDEFINED)
         End If
-        lblSensitivity02.Text = mclsCR.ObsConverter(mclsM06HTTSData.Sensitivity(1), False) & " " & GetLanguageTableLabelText(LABELPREFIX & 50)
+        lblSensitivity02.Text = mclsCR.ObsConverter(mclsM06HTTSData.Sensitivity(1), False) & " " & GetLanguageTableLabelText(LABELPREFIX & conDEVICE_SMOKE_LEVEL_OBS)
         lblGraph03_10.Text = lblSensitivity02.Text
 
     End Sub
