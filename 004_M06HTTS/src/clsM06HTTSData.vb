@@ -1241,7 +1241,7 @@ Public Class clsM06HTTSData
 
                 For counter As Integer = 0 To 9
 
-                    DIL01(counter) = CBool(BA.Get(counter))
+                    DIL01(counter) = BA.Get(counter)
 
                 Next
 
@@ -1253,7 +1253,7 @@ Public Class clsM06HTTSData
 
                 For counter As Integer = 0 To 9
 
-                    DIL02(counter) = CBool(BA.Get(counter))
+                    DIL02(counter) = BA.Get(counter)
 
                 Next
 

@@ -192,8 +192,8 @@ Partial Public Class frmM06HTTSDisplay
                 End Select
             End If
             'check parameters
-            If asParam.GetUpperBound(0) >= 0 Then DiagFileName = CStr(asParam(0))
-            If asParam.GetUpperBound(0) >= 0 Then msLoadedFileName = CStr(asParam(0))
+            If asParam.GetUpperBound(0) >= 0 Then DiagFileName = asParam(0)
+            If asParam.GetUpperBound(0) >= 0 Then msLoadedFileName = asParam(0)
             ' CByte throws on text that is not numeric or lies outside 0 to 255. The catch then
             ' skips the rest of this frame, including the decoding and AutoSave. A new language id
             ' given here does not re-read the menu texts, which are set only in ParamIn.

@@ -335,9 +335,9 @@ Partial Public Class frmM11HODADisplay
                 If MnuFahrenheitToolStripMenuItem.Checked = True Then
                     ' Temperature is held in Celsius and converted only for display. Masking with
                     ' &H7F leaves 17 and 18 unchanged.
-                    lblTemperature.Text = mclsCR.Celsius2Fahrenheit(.Temperature, 1) & " " & GetLanguageTableLabelText(LABELPREFIX & (CStr(18 And &H7F))) 'F
+                    lblTemperature.Text = mclsCR.Celsius2Fahrenheit(.Temperature, 1) & " " & GetLanguageTableLabelText(LABELPREFIX & 18) 'F
                 Else
-                    lblTemperature.Text = Format$(.Temperature, "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & (CStr(17 And &H7F))) 'C
+                    lblTemperature.Text = Format$(.Temperature, "#0.0") & " " & GetLanguageTableLabelText(LABELPREFIX & 17) 'C
                 End If
 
                 ' Tag remembers which caption was last written, so the caption is only rewritten
