@@ -65,8 +65,10 @@ Public Class LiveTests
     Public Sub Dispose() Implements IDisposable.Dispose
         GetType(IO.Ports.SerialPort).GetField("is_open", BF).SetValue(M(mMain, "objSerialPort"), False)
         M(mMain, "mblnCloseDisplayOnly") = True
-        Dim d = M(mMain, "mM01HDisplay")
-        If d IsNot Nothing Then d.DisplayClose()
+        For Each s In {"mM01HDisplay", "mM07HDisplay"}
+            Dim d = M(mMain, s)
+            If d IsNot Nothing Then d.DisplayClose()
+        Next
         mMain.Dispose()
         mSocat.Kill() : mSocat.WaitForExit()
         mFarIn.Dispose() : mFarOut.Dispose()
@@ -122,6 +124,24 @@ Public Class LiveTests
         Dim b = M(f, "btnResetAlarm")
         b.GetType().GetMethod("OnClick", BF).Invoke(b, {EventArgs.Empty})
         Assert.True(Pump(Function() Far().Contains("02-02-01-01-00-06")))
+    End Sub
+
+    <Fact>
+    Public Sub Live_ChosenSerial_HeaderOnlyReplyIsNoEcho()
+        ' a T-MS (device 7, serial 1020304h) answers, then the device search chooses serial 99
+        Dim a() As Byte = {2, 8, 7, 1, 1, 2, 3, 4, 0, 0, 0, 0}
+        a(11) = CByte(a.Take(10).Sum(Function(b) CInt(b)))
+        mFarOut.Write(a, 0, a.Length) : mFarOut.Flush()
+        Assert.True(Pump(Function() M(mMain, "mM07HDisplay") IsNot Nothing))
+        Dim f = CType(M(M(mMain, "mM07HDisplay"), "mDisplay"), Form)
+        M(f, "mSerialNumberChoosen") = 99UI : M(f, "mbytCmdNext") = CByte(1) : M(f, "mbLockSerialNumber") = False
+        Dim sReq As String = "02-08-07-01-00-00-00-63-"
+        Assert.True(Pump(Function() Far().Contains(sReq)))
+        ' the device's reply to subcommand 1 is the request's own 12 bytes
+        Dim iAt As Integer = Far().IndexOf(sReq) \ 3
+        SyncLock mRx : a = mRx.Skip(iAt).Take(12).ToArray() : End SyncLock
+        mFarOut.Write(a, 0, a.Length) : mFarOut.Flush()
+        Assert.True(Pump(Function() CType(M(f, "lblSerialDevice"), Control).Text = "99"))
     End Sub
 
 End Class

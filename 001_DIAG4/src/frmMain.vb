@@ -1261,11 +1261,13 @@ Partial Public Class frmMain
                 ' If the last four bytes equal those of the last command sent, the telegram counts
                 ' as the echo of that command and is dropped. Telegrams shorter than four bytes
                 ' are dropped too. Because mabytLastSendTelegram starts with four bytes, this test
-                ' can run before anything has been sent.
+                ' can run before anything has been sent. A subcommand 1 that names a serial is the
+                ' exception: the device's header-only reply to it is that request's own bytes.
                 If aRcvData(UBound(aRcvData) - 0) = mabytLastSendTelegram(UBound(mabytLastSendTelegram) - 0) And
                     aRcvData(UBound(aRcvData) - 1) = mabytLastSendTelegram(UBound(mabytLastSendTelegram) - 1) And
                     aRcvData(UBound(aRcvData) - 2) = mabytLastSendTelegram(UBound(mabytLastSendTelegram) - 2) And
-                    aRcvData(UBound(aRcvData) - 3) = mabytLastSendTelegram(UBound(mabytLastSendTelegram) - 3) Then
+                    aRcvData(UBound(aRcvData) - 3) = mabytLastSendTelegram(UBound(mabytLastSendTelegram) - 3) And
+                    Not (mabytLastSendTelegram.Length = 12 AndAlso mabytLastSendTelegram(3) = 1 AndAlso BitConverter.ToUInt32(mabytLastSendTelegram, 4) <> 0) Then
                     Exit Sub
                 End If
             Else
